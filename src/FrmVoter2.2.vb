@@ -3,11 +3,6 @@ Partial Friend Class FrmVoter2
 
     ' force voteon(off)
 
-    ''' <summary>
-    ''' Blocks the calling thread, here the UI thread, for the given milliseconds, so the form does
-    ''' not repaint during the wait.
-    ''' </summary>
-    Private Declare Sub Sleep Lib "kernel32" Alias "Sleep" (ByVal dwMilliseconds As Integer)
 
 
     'xxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxx

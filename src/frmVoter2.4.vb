@@ -8,10 +8,6 @@ Imports VB = Microsoft.VisualBasic
 Partial Friend Class FrmVoter2
 	Inherits System.Windows.Forms.Form
 
-	''' <summary>
-	''' Blocks the UI thread, so the callers run Application.DoEvents first to let the form repaint.
-	''' </summary>
-	Private Declare Sub Sleep Lib "kernel32" Alias "Sleep" (ByVal dwMilliseconds As Integer)
 
 	''' <summary>
 	''' Mode 1 keys through DTR and mode 2 through RTS; any other value changes nothing.
