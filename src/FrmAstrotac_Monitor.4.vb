@@ -29,8 +29,8 @@ Partial Friend Class FrmAstrotac_Monitor
 		'UPGRADE_WARNING: Couldn't resolve default property of object Result. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 		If InStr(result, "LS:") <> 0 Then shpConnected.FillColor = System.Drawing.Color.Lime
 		
-		' Only the AL text box updates are marshalled; when called off the UI thread they go to
-		' UpdateScreenUI through Invoke. The AL text is taken from character 11 to the end of the
+		' DataReceived calls this on the UI thread; were it called off that thread, only the AL
+		' text box updates would go to UpdateScreenUI through Invoke. The AL text is taken from character 11 to the end of the
 		' line, because "LS: AL 01 " and "]-O AL 01 " are 10 characters each. Mid stops at the end
 		' of the string when the requested length runs past it.
 		If Not Me.InvokeRequired Then
@@ -297,6 +297,7 @@ Partial Friend Class FrmAstrotac_Monitor
 						Case True
 							ShpVoter1Site2.FillColor = System.Drawing.Color.Magenta
 					End Select
+					sitevoted = 2
 					
 					
 					If ptttype = 0 Then PTTOn(v1mode) ''''Key up hardware
@@ -329,6 +330,7 @@ Partial Friend Class FrmAstrotac_Monitor
 						Case True
 							ShpVoter1Site4.FillColor = System.Drawing.Color.Magenta
 					End Select
+					sitevoted = 4
 					
 					If ptttype = 0 Then PTTOn(v1mode) ''''Key up hardware
 				Case "05"
@@ -345,6 +347,7 @@ Partial Friend Class FrmAstrotac_Monitor
 						Case True
 							ShpVoter1Site5.FillColor = System.Drawing.Color.Magenta
 					End Select
+					sitevoted = 5
 					
 					If ptttype = 0 Then PTTOn(v1mode) ''''Key up hardware
 				Case "06"
@@ -361,6 +364,7 @@ Partial Friend Class FrmAstrotac_Monitor
 						Case True
 							ShpVoter1Site6.FillColor = System.Drawing.Color.Magenta
 					End Select
+					sitevoted = 6
 					
 					If ptttype = 0 Then PTTOn(v1mode) ''''Key up hardware
 				Case "07"
@@ -377,6 +381,7 @@ Partial Friend Class FrmAstrotac_Monitor
 						Case True
 							ShpVoter1Site7.FillColor = System.Drawing.Color.Magenta
 					End Select
+					sitevoted = 7
 					
 					If ptttype = 0 Then PTTOn(v1mode) ''''Key up hardware
 				Case "08"
@@ -393,6 +398,7 @@ Partial Friend Class FrmAstrotac_Monitor
 						Case True
 							ShpVoter1Site8.FillColor = System.Drawing.Color.Magenta
 					End Select
+					sitevoted = 8
 					
 					If ptttype = 0 Then PTTOn(v1mode) ''''Key up hardware
 				Case "09"
@@ -408,6 +414,7 @@ Partial Friend Class FrmAstrotac_Monitor
 						Case True
 							ShpVoter1Site9.FillColor = System.Drawing.Color.Magenta
 					End Select
+					sitevoted = 9
 					
 					If ptttype = 0 Then PTTOn(v1mode) ''''Key up hardware
 				Case "10"
@@ -423,6 +430,7 @@ Partial Friend Class FrmAstrotac_Monitor
 						Case True
 							ShpVoter1Site10.FillColor = System.Drawing.Color.Magenta
 					End Select
+					sitevoted = 10
 					
 					If ptttype = 0 Then PTTOn(v1mode) ''''Key up hardware
 				Case "11"
@@ -438,6 +446,7 @@ Partial Friend Class FrmAstrotac_Monitor
 						Case True
 							ShpVoter1Site11.FillColor = System.Drawing.Color.Magenta
 					End Select
+					sitevoted = 11
 					
 					If ptttype = 0 Then PTTOn(v1mode) ''''Key up hardware
 				Case "12"
@@ -453,6 +462,7 @@ Partial Friend Class FrmAstrotac_Monitor
 						Case True
 							ShpVoter1Site12.FillColor = System.Drawing.Color.Magenta
 					End Select
+					sitevoted = 12
 					
 					If ptttype = 0 Then PTTOn(v1mode) ''''Key up hardware
 				Case "13"
@@ -468,6 +478,7 @@ Partial Friend Class FrmAstrotac_Monitor
 						Case True
 							ShpVoter1Site13.FillColor = System.Drawing.Color.Magenta
 					End Select
+					sitevoted = 13
 					
 					If ptttype = 0 Then PTTOn(v1mode) ''''Key up hardware
 				Case "14"
@@ -483,6 +494,7 @@ Partial Friend Class FrmAstrotac_Monitor
 						Case True
 							ShpVoter1Site14.FillColor = System.Drawing.Color.Magenta
 					End Select
+					sitevoted = 14
 					
 					If ptttype = 0 Then PTTOn(v1mode) ''''Key up hardware
 				Case "15"
@@ -498,6 +510,7 @@ Partial Friend Class FrmAstrotac_Monitor
 						Case True
 							ShpVoter1Site15.FillColor = System.Drawing.Color.Magenta
 					End Select
+					sitevoted = 15
 					
 					If ptttype = 0 Then PTTOn(v1mode) ''''Key up hardware
 				Case "16"
@@ -513,6 +526,7 @@ Partial Friend Class FrmAstrotac_Monitor
 						Case True
 							ShpVoter1Site16.FillColor = System.Drawing.Color.Magenta
 					End Select
+					sitevoted = 16
 					
 					If ptttype = 0 Then PTTOn(v1mode) ''''Key up hardware
 				Case Else

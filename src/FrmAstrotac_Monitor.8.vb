@@ -13,6 +13,7 @@ Friend Partial Class FrmAstrotac_Monitor
     ''' Signature must match UpdateVoterOutputUI, which Invoke calls on the UI thread.
     ''' </summary>
     Private Delegate Sub UpdateUIHandler(ByVal rxdata As String)
+    Private Delegate Sub UpdateScreenHandler(ByRef result As Object)
 
     Private Sub ShpVoter1Site11_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ShpVoter1Site11.Click
         On Error GoTo ErrorHandler
@@ -121,9 +122,11 @@ ErrorHandler:
                 result = buffer
                 Debug.Print("Voter1 DataReceived result=" & result)
                 buffer = ""
-                ' A CR right after another line end gives an empty result, which is skipped.
+                ' A CR right after another line end gives an empty result, which is skipped. Each
+                ' line is handed to UpdateScreen on the form's thread, where FrmControls is the
+                ' window shown; Invoke waits until it has run.
                 If Len(result) > 0 Then
-                    Call UpdateScreen(result)
+                    Me.Invoke(New UpdateScreenHandler(AddressOf UpdateScreen), result)
                 End If
             End If
         Next

@@ -22,8 +22,8 @@ Partial Friend Class FrmVoter2
 		If InStr(result, "LS:") Then
 			shpConnected.FillColor = Color.Lime
 		End If
-		' Only the site text boxes are handed to UpdateScreenUI. The status, vote and lock
-		' sections below still run on the calling thread either way.
+		' DataReceived calls this on the form's thread. Off that thread, only the site text boxes
+		' would be handed to UpdateScreenUI; the status, vote and lock sections below would not.
 		If InvokeRequired Then
 			Invoke(New UpdateUIHandler(AddressOf UpdateScreenUI), result)
 		Else

@@ -378,8 +378,10 @@ skip:
 					result = buffer
 					Debug.Print("Voter2 DataReceived result=" & result)
 					buffer = ""
-					' CRLF pairs and repeated CRs give empty lines, and those are not passed on.
-					If Len(result) > 0 Then UpdateScreen(result)
+					' CRLF pairs and repeated CRs give empty lines, and those are not passed on. Each
+					' line goes to UpdateScreen on the form's thread, where FrmControls2 is the
+					' window shown.
+					If Len(result) > 0 Then Me.Invoke(New UpdateScreenHandler(AddressOf UpdateScreen), result)
 				End If
 			Next i
 		End With

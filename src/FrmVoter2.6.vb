@@ -10,6 +10,7 @@ Partial Friend Class FrmVoter2
     ''' Same signature as UpdateScreenUI, so an instance of this delegate can wrap that method.
     ''' </summary>
     Private Delegate Sub UpdateUIHandler(ByVal rxdata As String)
+    Private Delegate Sub UpdateScreenHandler(ByRef result As Object)
 
     ''' <summary>
     ''' Copies the text of one status line into the box of each site whose tag the line contains.

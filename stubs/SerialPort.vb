@@ -48,8 +48,8 @@ Namespace Global.System.IO.Ports
                 Return dtr
             End Get
             Set(ByVal value As Boolean)
+                If IsOpen AndAlso value <> dtr Then Console.WriteLine(PortName & " DTR " & value)
                 dtr = value
-                If IsOpen Then Console.WriteLine(PortName & " DTR " & value)
             End Set
         End Property
 
@@ -58,8 +58,8 @@ Namespace Global.System.IO.Ports
                 Return rts
             End Get
             Set(ByVal value As Boolean)
+                If IsOpen AndAlso value <> rts Then Console.WriteLine(PortName & " RTS " & value)
                 rts = value
-                If IsOpen Then Console.WriteLine(PortName & " RTS " & value)
             End Set
         End Property
 
