@@ -1,0 +1,203 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Text
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs the program's forms for a test on a thread of their own, so each test has its own default
+''' form instances; answers the message and input boxes they open; waits while the forms run.
+''' </summary>
+Friend Module Helpers
+
+    Public ReadOnly Property VoterExe As String
+        Get
+            Return Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs/Voter/bin/Debug/net48/Voter.exe"))
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Runs body on a new thread with the settings cleared, then disposes the forms it left open.
+    ''' </summary>
+    Public Sub OnFormsThread(ByVal body As Action)
+        Dim failure As Exception = Nothing
+        Dim worker As New Thread(
+            Sub()
+                Try
+                    Try
+                        DeleteSetting("Astrotac Monitor")
+                    Catch
+                    End Try
+                    body()
+                Catch ex As Exception
+                    failure = ex
+                Finally
+                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                        f.Dispose()
+                    Next
+                End Try
+            End Sub)
+        worker.SetApartmentState(ApartmentState.STA)
+        worker.Start()
+        worker.Join()
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ''' <summary>
+    ''' The start as the program makes it: My.MyApplication creates the main form, which is shown.
+    ''' </summary>
+    Public Function StartMain() As FrmAstrotac_Monitor
+        Dim app As New Global.Astrotac_Monitor.My.MyApplication()
+        Dim base As Type = GetType(Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase)
+        base.GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(app, Nothing)
+        Dim main As FrmAstrotac_Monitor = CType(base.GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(app), FrmAstrotac_Monitor)
+        main.Show()
+        Pump(100)
+        Return main
+    End Function
+
+    Public Sub Pump(ByVal milliseconds As Integer)
+        Dim until As Date = Now.AddMilliseconds(milliseconds)
+        Do
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop While Now < until
+    End Sub
+
+    ''' <summary>
+    ''' Keeps the forms running until condition holds or ten seconds pass; returns the condition.
+    ''' </summary>
+    Public Function WaitFor(ByVal condition As Func(Of Boolean)) As Boolean
+        Dim until As Date = Now.AddSeconds(10)
+        Do Until condition()
+            If Now > until Then Return False
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Clicks a lamp as the mouse does.
+    ''' </summary>
+    Public Sub ClickLamp(ByVal lamp As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(lamp, New Object() {EventArgs.Empty})
+        Pump(50)
+    End Sub
+
+    ''' <summary>
+    ''' Types a key into a control as the keyboard does.
+    ''' </summary>
+    Public Sub TypeKeys(ByVal box As Control, ByVal keys As String)
+        For Each key As Char In keys
+            GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, New Object() {New KeyPressEventArgs(key)})
+        Next
+    End Sub
+End Module
+
+''' <summary>
+''' Answers the next modal box that opens on this thread: types into its text box when there is
+''' one, then presses the given button. Text holds what the box said.
+''' </summary>
+Friend Class BoxAnswer
+    Public Text As String
+    Public Caption As String
+    Private WithEvents watch As New System.Windows.Forms.Timer With {.Interval = 50, .Enabled = True}
+    Private ReadOnly reply As DialogResult
+    Private ReadOnly typed As String
+
+    Public Sub New(ByVal reply As DialogResult, Optional ByVal typed As String = Nothing)
+        Me.reply = reply
+        Me.typed = typed
+    End Sub
+
+    Private Sub watch_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles watch.Tick
+        For Each box As Form In Application.OpenForms
+            If box.Modal Then
+                watch.Stop()
+                Caption = box.Text
+                Dim message As FieldInfo = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                If message IsNot Nothing Then Text = CStr(message.GetValue(box))
+                For Each c As Control In box.Controls
+                    If TypeOf c Is Label Then Text = c.Text
+                    If TypeOf c Is TextBox AndAlso typed IsNot Nothing Then c.Text = typed
+                Next
+                box.DialogResult = reply
+                Exit Sub
+            End If
+        Next
+    End Sub
+End Class
+
+''' <summary>
+''' A serial port of the program's (COMn in the working directory) whose other end is this test:
+''' a pseudo-terminal pair that socat makes.
+''' </summary>
+Friend Class Line
+    Implements IDisposable
+
+    Private ReadOnly socat As Process
+    Private ReadOnly port As String
+    Private stream As FileStream
+    Private ReadOnly incoming As New StringBuilder()
+
+    ''' <summary>
+    ''' With a voter status, the other end is the voter stand-in rather than the test.
+    ''' </summary>
+    Public Sub New(ByVal port As String, Optional ByVal voterStatus As String = Nothing)
+        Me.port = port
+        Dim other As String = If(voterStatus Is Nothing, "pty,link=" & port & ".peer,raw,echo=0", "EXEC:""mono " & VoterExe & " " & voterStatus & """")
+        socat = Process.Start(New ProcessStartInfo("socat", "pty,link=" & port & ",raw,echo=0 " & other) With {.UseShellExecute = False})
+        WaitFor(Function() File.Exists(port) AndAlso (voterStatus IsNot Nothing OrElse File.Exists(port & ".peer")))
+        If voterStatus Is Nothing Then
+            stream = New FileStream(port & ".peer", FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite, 1)
+            Dim reader As New Thread(AddressOf ReadLoop) With {.IsBackground = True}
+            reader.Start()
+        Else
+            Thread.Sleep(1500)
+        End If
+    End Sub
+
+    Private Sub ReadLoop()
+        Dim buffer(255) As Byte
+        Try
+            Do
+                Dim count As Integer = stream.Read(buffer, 0, buffer.Length)
+                If count <= 0 Then Exit Do
+                SyncLock incoming
+                    incoming.Append(Encoding.ASCII.GetString(buffer, 0, count))
+                End SyncLock
+            Loop
+        Catch
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' All that the program has written to the port so far.
+    ''' </summary>
+    Public ReadOnly Property Received As String
+        Get
+            SyncLock incoming
+                Return incoming.ToString()
+            End SyncLock
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Sends lines as the voter does, each ending in CR LF.
+    ''' </summary>
+    Public Sub Send(ParamArray lines As String())
+        Dim bytes As Byte() = Encoding.ASCII.GetBytes(String.Join("", lines.Select(Function(l) l & vbCrLf)))
+        stream.Write(bytes, 0, bytes.Length)
+        stream.Flush()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If stream IsNot Nothing Then stream.Dispose()
+        If Not socat.HasExited Then socat.Kill()
+        socat.WaitForExit()
+        File.Delete(port)
+        File.Delete(port & ".peer")
+    End Sub
+End Class
