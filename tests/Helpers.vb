@@ -147,11 +147,11 @@ Friend Class Line
     ''' </summary>
     Public Sub New(ByVal port As String, Optional ByVal voterStatus As String = Nothing)
         Me.port = port
-        Dim other As String = If(voterStatus Is Nothing, "pty,link=" & port & ".peer,raw,echo=0", "EXEC:""mono " & VoterExe & " " & voterStatus & """")
+        Dim other As String = If(voterStatus Is Nothing, "pty,link=peer." & port & ",raw,echo=0", "EXEC:""mono " & VoterExe & " " & voterStatus & """")
         socat = Process.Start(New ProcessStartInfo("socat", "pty,link=" & port & ",raw,echo=0 " & other) With {.UseShellExecute = False})
-        WaitFor(Function() File.Exists(port) AndAlso (voterStatus IsNot Nothing OrElse File.Exists(port & ".peer")))
+        WaitFor(Function() File.Exists(port) AndAlso (voterStatus IsNot Nothing OrElse File.Exists("peer." & port)))
         If voterStatus Is Nothing Then
-            stream = New FileStream(port & ".peer", FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite, 1)
+            stream = New FileStream("peer." & port, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite, 1)
             Dim reader As New Thread(AddressOf ReadLoop) With {.IsBackground = True}
             reader.Start()
         Else
@@ -198,6 +198,6 @@ Friend Class Line
         If Not socat.HasExited Then socat.Kill()
         socat.WaitForExit()
         File.Delete(port)
-        File.Delete(port & ".peer")
+        File.Delete("peer." & port)
     End Sub
 End Class
