@@ -10,6 +10,7 @@ Partial Friend Class FrmVoter2
 		On Error GoTo err_Renamed
 
 		ptttype = Val(GetSetting("Astrotac Monitor", "settings", "ptttype", "0"))
+		softstat = GetSetting("Astrotac Monitor", "settings", "softstat", "0")
 		' Each statistics tick stands for half a second. The vote time conversion divides by 1000
 		' for this reason.
 		statinterval = 500
@@ -176,9 +177,9 @@ Partial Friend Class FrmVoter2
 		Exit Sub
 
 err_Renamed:
-		' Error 8002 is handled as a wrong port choice: a prompt is shown and the indicator turns
-		' red. Every other error shows its number and text.
-		If Err.Number = 8002 Then
+		' Error 57, which a port that cannot be opened raises, is handled as a wrong port choice: a
+		' prompt is shown and the indicator turns red. Every other error shows its number and text.
+		If Err.Number = 57 Then
 			MsgBox("Please select a valid com port for voter 2 and click Connect Voter.", MsgBoxStyle.Information)
 			shpConnected.FillColor = System.Drawing.Color.Red
 		Else

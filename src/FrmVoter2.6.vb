@@ -295,8 +295,8 @@ UIError_Renamed:
 
         On Error GoTo UIError_Renamed
 
-        ' The site number comes from the shape name. Only sites 1 and 2 have a shape and a click
-        ' handler in this form.
+        ' The site number comes from the shape name; each of the sixteen site shapes has its own
+        ' click handler in this form.
         ForceVoteOnOff(1)
         ' As in the receiver handlers, this keeps a successful call from reaching the message box.
         Exit Sub
@@ -314,6 +314,160 @@ UIError_Renamed:
 
 UIError_Renamed:
         MsgBox("vb.NET runtime error (ShpVoter1Site2.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+    End Sub
+
+    Private Sub ShpVoter1Site3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site3.Click
+
+        On Error GoTo UIError_Renamed
+
+        ForceVoteOnOff(3)
+        Exit Sub
+
+UIError_Renamed:
+        MsgBox("vb.NET runtime error (ShpVoter1Site3.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+    End Sub
+
+    Private Sub ShpVoter1Site4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site4.Click
+
+        On Error GoTo UIError_Renamed
+
+        ForceVoteOnOff(4)
+        Exit Sub
+
+UIError_Renamed:
+        MsgBox("vb.NET runtime error (ShpVoter1Site4.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+    End Sub
+
+    Private Sub ShpVoter1Site5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site5.Click
+
+        On Error GoTo UIError_Renamed
+
+        ForceVoteOnOff(5)
+        Exit Sub
+
+UIError_Renamed:
+        MsgBox("vb.NET runtime error (ShpVoter1Site5.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+    End Sub
+
+    Private Sub ShpVoter1Site6_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site6.Click
+
+        On Error GoTo UIError_Renamed
+
+        ForceVoteOnOff(6)
+        Exit Sub
+
+UIError_Renamed:
+        MsgBox("vb.NET runtime error (ShpVoter1Site6.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+    End Sub
+
+    Private Sub ShpVoter1Site7_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site7.Click
+
+        On Error GoTo UIError_Renamed
+
+        ForceVoteOnOff(7)
+        Exit Sub
+
+UIError_Renamed:
+        MsgBox("vb.NET runtime error (ShpVoter1Site7.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+    End Sub
+
+    Private Sub ShpVoter1Site8_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site8.Click
+
+        On Error GoTo UIError_Renamed
+
+        ForceVoteOnOff(8)
+        Exit Sub
+
+UIError_Renamed:
+        MsgBox("vb.NET runtime error (ShpVoter1Site8.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+    End Sub
+
+    Private Sub ShpVoter1Site9_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site9.Click
+
+        On Error GoTo UIError_Renamed
+
+        ForceVoteOnOff(9)
+        Exit Sub
+
+UIError_Renamed:
+        MsgBox("vb.NET runtime error (ShpVoter1Site9.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+    End Sub
+
+    Private Sub ShpVoter1Site10_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site10.Click
+
+        On Error GoTo UIError_Renamed
+
+        ForceVoteOnOff(10)
+        Exit Sub
+
+UIError_Renamed:
+        MsgBox("vb.NET runtime error (ShpVoter1Site10.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+    End Sub
+
+    Private Sub ShpVoter1Site11_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site11.Click
+
+        On Error GoTo UIError_Renamed
+
+        ForceVoteOnOff(11)
+        Exit Sub
+
+UIError_Renamed:
+        MsgBox("vb.NET runtime error (ShpVoter1Site11.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+    End Sub
+
+    Private Sub ShpVoter1Site12_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site12.Click
+
+        On Error GoTo UIError_Renamed
+
+        ForceVoteOnOff(12)
+        Exit Sub
+
+UIError_Renamed:
+        MsgBox("vb.NET runtime error (ShpVoter1Site12.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+    End Sub
+
+    Private Sub ShpVoter1Site13_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site13.Click
+
+        On Error GoTo UIError_Renamed
+
+        ForceVoteOnOff(13)
+        Exit Sub
+
+UIError_Renamed:
+        MsgBox("vb.NET runtime error (ShpVoter1Site13.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+    End Sub
+
+    Private Sub ShpVoter1Site14_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site14.Click
+
+        On Error GoTo UIError_Renamed
+
+        ForceVoteOnOff(14)
+        Exit Sub
+
+UIError_Renamed:
+        MsgBox("vb.NET runtime error (ShpVoter1Site14.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+    End Sub
+
+    Private Sub ShpVoter1Site15_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site15.Click
+
+        On Error GoTo UIError_Renamed
+
+        ForceVoteOnOff(15)
+        Exit Sub
+
+UIError_Renamed:
+        MsgBox("vb.NET runtime error (ShpVoter1Site15.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+    End Sub
+
+    Private Sub ShpVoter1Site16_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site16.Click
+
+        On Error GoTo UIError_Renamed
+
+        ForceVoteOnOff(16)
+        Exit Sub
+
+UIError_Renamed:
+        MsgBox("vb.NET runtime error (ShpVoter1Site16.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
 End Class

@@ -111,11 +111,13 @@ Namespace Global.System.IO.Ports
                 Catch ex As Exception
                     Exit Do
                 End Try
-                If count <= 0 OrElse reader IsNot stream Then Exit Do
+                If count <= 0 OrElse Not IsOpen Then Exit Do
                 SyncLock received
                     received.Append(Encoding.ASCII.GetString(buffer, 0, count))
                 End SyncLock
                 RaiseEvent DataReceived(Me, New SerialDataReceivedEventArgs())
+                ' A read that was waiting when the port closed and opened again ends here.
+                If reader IsNot stream Then Exit Do
             Loop
         End Sub
 

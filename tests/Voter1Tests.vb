@@ -95,7 +95,7 @@ Public Class Voter1Tests
                     Dim main As FrmAstrotac_Monitor = StartMain()
                     main.BtnConnect.PerformClick()
                     Assert.Equal(Color.Lime, main.shpConnected.FillColor)
-                    Assert.True(WaitFor(Function() main.txtVoter1Site8.Text = "Receiver 8"))
+                    Assert.True(WaitFor(Function() main.ShpVoter1RX5.FillColor = Color.Red))
                 End Using
             End Sub)
     End Sub
