@@ -18,15 +18,16 @@ Friend Module Helpers
     End Property
 
     ''' <summary>
-    ''' Runs body on a new thread with the settings cleared, then disposes the forms it left open.
+    ''' Runs body on a new thread, with the settings cleared unless kept, then disposes the forms
+    ''' it left open.
     ''' </summary>
-    Public Sub OnFormsThread(ByVal body As Action)
+    Public Sub OnFormsThread(ByVal body As Action, Optional ByVal keepSettings As Boolean = False)
         Dim failure As Exception = Nothing
         Dim worker As New Thread(
             Sub()
                 Try
                     Try
-                        DeleteSetting("Astrotac Monitor")
+                        If Not keepSettings Then DeleteSetting("Astrotac Monitor")
                     Catch
                     End Try
                     body()
@@ -104,6 +105,7 @@ Friend Class BoxAnswer
     Public Text As String
     Public Caption As String
     Private WithEvents watch As New System.Windows.Forms.Timer With {.Interval = 50, .Enabled = True}
+    Private Shared ReadOnly answered As New List(Of Form)
     Private ReadOnly reply As DialogResult
     Private ReadOnly typed As String
 
@@ -114,7 +116,8 @@ Friend Class BoxAnswer
 
     Private Sub watch_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles watch.Tick
         For Each box As Form In Application.OpenForms
-            If box.Modal Then
+            If box.Modal AndAlso Not answered.Contains(box) Then
+                answered.Add(box)
                 watch.Stop()
                 Caption = box.Text
                 Dim message As FieldInfo = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
