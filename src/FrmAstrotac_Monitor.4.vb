@@ -29,10 +29,10 @@ Partial Friend Class FrmAstrotac_Monitor
 		'UPGRADE_WARNING: Couldn't resolve default property of object Result. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 		If InStr(result, "LS:") <> 0 Then shpConnected.FillColor = System.Drawing.Color.Lime
 		
-		' DataReceived calls this on the UI thread; were it called off that thread, only the AL
-		' text box updates would go to UpdateScreenUI through Invoke. The AL text is taken from character 11 to the end of the
-		' line, because "LS: AL 01 " and "]-O AL 01 " are 10 characters each. Mid stops at the end
-		' of the string when the requested length runs past it.
+		' DataReceived calls this on the UI thread; off that thread, only the AL text box updates
+		' would go to UpdateScreenUI through Invoke. The AL text is taken from character 11 to the
+		' end of the line, because "LS: AL 01 " and "]-O AL 01 " are 10 characters each. Mid stops
+		' at the end of the string when the requested length runs past it.
 		If Not Me.InvokeRequired Then
 			
 			' We are in the same thread and control may be updated directly

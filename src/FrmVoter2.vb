@@ -30,8 +30,7 @@ Partial Friend Class FrmVoter2
 	Public WithEvents txtVoter1Site15 As System.Windows.Forms.TextBox
 	Public WithEvents txtVoter1Site14 As System.Windows.Forms.TextBox
 	''' <summary>
-	''' OvalShape comes from the PowerPacks library, which must be present at run time for this form
-	''' to load.
+	''' OvalShape is the program's own lamp control.
 	''' </summary>
 	Friend WithEvents ShpVoter1RX1 As OvalShape
 	Friend WithEvents ShpVoter1RX2 As OvalShape
