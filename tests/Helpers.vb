@@ -40,8 +40,9 @@ Friend Module Helpers
                 End Try
             End Sub)
         worker.SetApartmentState(ApartmentState.STA)
+        worker.IsBackground = True
         worker.Start()
-        worker.Join()
+        If Not worker.Join(60000) Then Throw New TimeoutException("The forms did not finish within a minute; a box may be open.")
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 

@@ -181,9 +181,8 @@ Public Class MainWindowTests
                 Environment.SetEnvironmentVariable("PATH", bin & ":" & Environment.GetEnvironmentVariable("PATH"))
                 Dim main As FrmAstrotac_Monitor = StartMain()
                 main.MnuViewReadMe.PerformClick()
-                Assert.True(WaitFor(Function() File.Exists(bin & "/opened")))
+                Assert.True(WaitFor(Function() File.Exists(bin & "/opened") AndAlso File.ReadAllText(bin & "/opened").EndsWith("\readme.txt")))
                 Dim opened As String = File.ReadAllText(bin & "/opened")
-                Assert.EndsWith("\readme.txt", opened)
                 Assert.Contains("AstroTAC Monitor", File.ReadAllText(opened.Replace("\", "/")))
             End Sub)
     End Sub

@@ -56,8 +56,8 @@ Public Class Voter2Tests
                     UsePorts(True)
                     Dim voter2 As FrmVoter2 = ShowVoter2()
                     voter2.BtnConnect.PerformClick()
-                    Assert.True(WaitFor(Function() voter2.ShpVoter1Site1.FillColor = Color.Lime))
-                    Assert.Equal({Color.Cyan, Color.Yellow, Color.Blue, Color.Red}, {voter2.ShpVoter1RX1, voter2.ShpVoter1RX2, voter2.ShpVoter1RX4, voter2.ShpVoter1RX6}.Select(Function(l) l.FillColor))
+                    Dim expected As Color() = {Color.Cyan, Color.Yellow, Color.Blue, Color.Red, Color.Lime}
+                    Assert.True(WaitFor(Function() expected.SequenceEqual({voter2.ShpVoter1RX1, voter2.ShpVoter1RX2, voter2.ShpVoter1RX4, voter2.ShpVoter1RX6, voter2.ShpVoter1Site1}.Select(Function(l) l.FillColor))))
                     Assert.True(voter2.SerialPort2.DtrEnable)
                     Assert.Equal(Color.Red, voter2.shpPtt.FillColor)
                     TypeKeys(voter2.TxtVoterOutput, "exit" & vbCr)
