@@ -132,7 +132,7 @@
 		Me.txtSiteIdle.Location = New System.Drawing.Point(88, 72)
 		Me.txtSiteIdle.Name = "txtSiteIdle"
 		Me.txtSiteIdle.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.txtSiteIdle.Size = New System.Drawing.Size(97, 17)
+		Me.txtSiteIdle.Size = New System.Drawing.Size(97, 25)
 		Me.txtSiteIdle.TabIndex = 3
 		Me.txtSiteIdle.Text = "Site Idle"
 		'
@@ -145,7 +145,7 @@
 		Me.txtFailed.Location = New System.Drawing.Point(88, 40)
 		Me.txtFailed.Name = "txtFailed"
 		Me.txtFailed.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.txtFailed.Size = New System.Drawing.Size(97, 17)
+		Me.txtFailed.Size = New System.Drawing.Size(97, 25)
 		Me.txtFailed.TabIndex = 2
 		Me.txtFailed.Text = "Site Failed"
 		'
@@ -158,7 +158,7 @@
 		Me.txtVoted.Location = New System.Drawing.Point(88, 8)
 		Me.txtVoted.Name = "txtVoted"
 		Me.txtVoted.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.txtVoted.Size = New System.Drawing.Size(97, 17)
+		Me.txtVoted.Size = New System.Drawing.Size(97, 25)
 		Me.txtVoted.TabIndex = 1
 		Me.txtVoted.Text = "Site Voted"
 		'
