@@ -11,6 +11,32 @@ Imports System.Threading
 ''' </summary>
 Friend Module Helpers
 
+    ''' <summary>
+    ''' xunit runs the tests in the folder of their build, which outlasts a run; they go back to the
+    ''' folder that tests/run made for this run, so that no port or file an earlier run left is taken
+    ''' for one of this run. Before the tests' domain unloads, the settings are written.
+    ''' </summary>
+    Sub New()
+        Directory.SetCurrentDirectory(Environment.GetEnvironmentVariable("PWD"))
+        AddHandler AppDomain.CurrentDomain.DomainUnload, AddressOf WaitForSettingsWritten
+    End Sub
+
+    ''' <summary>
+    ''' Mono writes settings from timers that run three seconds after a change. Unloading the domain
+    ''' while they are still due can abort their scheduler in the middle of its work, which the runner
+    ''' takes for an unhandled exception and hangs on; so the unload waits until none is left.
+    ''' </summary>
+    Private Sub WaitForSettingsWritten(ByVal sender As Object, ByVal e As EventArgs)
+        Dim scheduler As Type = GetType(Threading.Timer).GetNestedType("Scheduler", BindingFlags.NonPublic)
+        Dim instance As Object = scheduler?.GetField("instance", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        If instance Is Nothing Then Exit Sub
+        Dim timers As ICollection = CType(scheduler.GetField("list", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(instance), ICollection)
+        Dim until As Date = Now.AddSeconds(10)
+        Do While timers.Count > 0 AndAlso Now < until
+            Thread.Sleep(10)
+        Loop
+    End Sub
+
     Public ReadOnly Property VoterExe As String
         Get
             Return Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs/Voter/bin/Debug/net48/Voter.exe"))
@@ -34,6 +60,7 @@ Friend Module Helpers
                 Catch ex As Exception
                     failure = ex
                 Finally
+                    WaitFor(Function() Not Application.OpenForms.Cast(Of Form).Any(AddressOf Reading))
                     For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
                         f.Dispose()
                     Next
@@ -45,6 +72,21 @@ Friend Module Helpers
         If Not worker.Join(60000) Then Throw New TimeoutException("The forms did not finish within a minute; a box may be open.")
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
+
+    ''' <summary>
+    ''' Whether a serial port of the form still reads. A port hands what it reads to its form through
+    ''' Invoke, which waits for the forms' thread; so that thread runs the forms until the readers,
+    ''' whose lines are gone by then, have ended, and no reader is left waiting on a disposed form.
+    ''' </summary>
+    Private Function Reading(ByVal f As Form) As Boolean
+        For Each field As FieldInfo In f.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
+            If field.FieldType.FullName = "System.IO.Ports.SerialPort" AndAlso field.GetValue(f) IsNot Nothing Then
+                Dim reader As Thread = CType(field.FieldType.GetField("readThread", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(field.GetValue(f)), Thread)
+                If reader IsNot Nothing AndAlso reader.IsAlive Then Return True
+            End If
+        Next
+        Return False
+    End Function
 
     ''' <summary>
     ''' The start as the program makes it: My.MyApplication creates the main form, which is shown.
