@@ -201,7 +201,12 @@ Friend Class Line
             Dim reader As New Thread(AddressOf ReadLoop) With {.IsBackground = True}
             reader.Start()
         Else
-            Thread.Sleep(1500)
+            ' The voter has started once it answers a CR with its prompt.
+            Using voter As New FileStream(port, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite, 1)
+                voter.WriteByte(13)
+                voter.Flush()
+                Call New StreamReader(voter).ReadLine()
+            End Using
         End If
     End Sub
 
