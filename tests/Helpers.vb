@@ -80,8 +80,9 @@ Friend Module Helpers
     ''' </summary>
     Private Function Reading(ByVal f As Form) As Boolean
         For Each field As FieldInfo In f.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
-            If field.FieldType.FullName = "System.IO.Ports.SerialPort" AndAlso field.GetValue(f) IsNot Nothing Then
-                Dim reader As Thread = CType(field.FieldType.GetField("readThread", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(field.GetValue(f)), Thread)
+            Dim port As Object = field.GetValue(f)
+            If field.FieldType.FullName = "System.IO.Ports.SerialPort" AndAlso port IsNot Nothing Then
+                Dim reader As Thread = CType(field.FieldType.GetField("readThread", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(port), Thread)
                 If reader IsNot Nothing AndAlso reader.IsAlive Then Return True
             End If
         Next
