@@ -69,9 +69,26 @@ Friend Module Helpers
         worker.SetApartmentState(ApartmentState.STA)
         worker.IsBackground = True
         worker.Start()
-        If Not worker.Join(60000) Then Throw New TimeoutException("The forms did not finish within a minute; a box may be open.")
+        If Not worker.Join(60000) Then
+            ' The boxes left open are closed, so that their forms end before the next test starts.
+            Dim boxes As Form() = Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToArray()
+            For Each box As Form In boxes
+                box.BeginInvoke(Sub() box.DialogResult = DialogResult.Cancel)
+            Next
+            worker.Join(10000)
+            Throw New TimeoutException("The forms did not finish within a minute; boxes left open: " & String.Join(", ", boxes.Select(AddressOf BoxText)))
+        End If
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
+
+    ''' <summary>
+    ''' What a message or input box says.
+    ''' </summary>
+    Public Function BoxText(ByVal box As Form) As String
+        Dim message As FieldInfo = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+        If message IsNot Nothing Then Return CStr(message.GetValue(box))
+        Return box.Controls.OfType(Of Label).Select(Function(l) l.Text).LastOrDefault()
+    End Function
 
     ''' <summary>
     ''' Whether a serial port of the form still reads. A port hands what it reads to its form through
@@ -164,11 +181,9 @@ Friend Class BoxAnswer
                 answered.Add(box)
                 watch.Stop()
                 Caption = box.Text
-                Dim message As FieldInfo = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                If message IsNot Nothing Then Text = CStr(message.GetValue(box))
-                For Each c As Control In box.Controls
-                    If TypeOf c Is Label Then Text = c.Text
-                    If TypeOf c Is TextBox AndAlso typed IsNot Nothing Then c.Text = typed
+                Text = BoxText(box)
+                For Each c As TextBox In box.Controls.OfType(Of TextBox)
+                    If typed IsNot Nothing Then c.Text = typed
                 Next
                 box.DialogResult = reply
                 Exit Sub
