@@ -31,8 +31,11 @@ err1:
 
     Private Sub SaveRegistry()
         On Error GoTo err1
-        SaveSetting("Astrotac Monitor", "settings", "FormTop", Me.Top)
-        SaveSetting("Astrotac Monitor", "settings", "FormLeft", Me.Left)
+        ' A minimized window is off the screen, so its position is not saved.
+        If Me.WindowState <> FormWindowState.Minimized Then
+            SaveSetting("Astrotac Monitor", "settings", "FormTop", Me.Top)
+            SaveSetting("Astrotac Monitor", "settings", "FormLeft", Me.Left)
+        End If
         ' Mode 1 saves each site as a rounded percent with allrxtime as 100, so the ratio survives
         ' a reload: rtime 45 of allrxtime 180 is stored as 25 of 100.
         Select Case softstat
@@ -76,8 +79,11 @@ err1:
         End If
         Exit Sub
 
+' The error is shown, then the routine goes on with the next statement, so a failed write of
+' "exit" still closes both ports.
 err1:
         MsgBox("vb.NET runtime error (ClosePorts): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
+        Resume Next
     End Sub
 
     Private Sub FillStat()

@@ -57,10 +57,10 @@ vb_er1:
             MsgBox("Please enter a timer value between 100 and 5000.", , "Statistics Timer Interval Value Error")
             Exit Sub
         End If
-        ' The setting is saved as the typed text, while the running value is taken with Val. Both
-        ' are updated only after the range check passes.
-        SaveSetting("Astrotac Monitor", "settings", "statinterval", response)
-        statinterval = Val(response)
+        ' The setting and the running value both take the number that the range check tested, so
+        ' "1,000" gives 1000. Both are updated only after the range check passes.
+        SaveSetting("Astrotac Monitor", "settings", "statinterval", CDbl(response))
+        statinterval = CDbl(response)
         ' Setting Interval takes effect on the running timer with no restart.
         TmrStatistics.Interval = statinterval
         Debug.Print("statinterval changed to " & statinterval)

@@ -177,9 +177,10 @@ Partial Friend Class FrmVoter2
 		Exit Sub
 
 err_Renamed:
-		' Error 57, which a port that cannot be opened raises, is handled as a wrong port choice: a
-		' prompt is shown and the indicator turns red. Every other error shows its number and text.
-		If Err.Number = 57 Then
+		' Error 57, which a port that does not exist raises, and the access error of a port that is
+		' in use are handled as a wrong port choice: a prompt is shown and the indicator turns red.
+		' Every other error shows its number and text.
+		If Err.Number = 57 Or TypeOf Err.GetException() Is UnauthorizedAccessException Then
 			MsgBox("Please select a valid com port for voter 2 and click Connect Voter.", MsgBoxStyle.Information)
 			shpConnected.FillColor = System.Drawing.Color.Red
 		Else

@@ -312,8 +312,11 @@ errorhandler:
     Private Sub SetupComPorts_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         '==============================================================================
         '       SAVE SETUP COM PORTS TOP AND LEFT LOCATION TO REGISTRY
+        '       (NOT WHEN MINIMIZED, WHERE THE LOCATION IS OFF THE SCREEN)
         '==============================================================================
-        SaveSetting("Astrotac Monitor", "settings", "SetupComPortsTop", Me.Top)
-        SaveSetting("Astrotac Monitor", "settings", "SetupComPortsLeft", Me.Left)
+        If Me.WindowState <> FormWindowState.Minimized Then
+            SaveSetting("Astrotac Monitor", "settings", "SetupComPortsTop", Me.Top)
+            SaveSetting("Astrotac Monitor", "settings", "SetupComPortsLeft", Me.Left)
+        End If
     End Sub
 End Class

@@ -30,8 +30,10 @@ vbHandler:
 
 		Debug.Print(Me.Name & " form closed event")
         
-		'this saves the form location
-		SaveSetting("Astrotac Monitor", "settings", "ColorsTop", CStr(Me.Top))
-		SaveSetting("Astrotac Monitor", "settings", "ColorsLeft", CStr(Me.Left))
+		'this saves the form location, unless it is minimized and so off the screen
+		If WindowState <> FormWindowState.Minimized Then
+			SaveSetting("Astrotac Monitor", "settings", "ColorsTop", CStr(Me.Top))
+			SaveSetting("Astrotac Monitor", "settings", "ColorsLeft", CStr(Me.Left))
+		End If
 	End Sub
 End Class

@@ -27,12 +27,15 @@ L0:
 	End Sub
 
 	''' <summary>
-	''' Runs on every close, so closing from the title bar also saves the position.
+	''' Runs on every close, so closing from the title bar also saves the position; a minimized
+	''' window, whose position is off the screen, keeps the position saved before.
 	''' </summary>
 	Private Sub FrmStatistics_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 		Debug.Print(Me.Name & " form closed event")
-		SaveSetting("Astrotac Monitor", "settings", "StatisticsTop", CStr(Me.Top))
-		SaveSetting("Astrotac Monitor", "settings", "StatisticsLeft", CStr(Me.Left))
+		If WindowState <> FormWindowState.Minimized Then
+			SaveSetting("Astrotac Monitor", "settings", "StatisticsTop", CStr(Me.Top))
+			SaveSetting("Astrotac Monitor", "settings", "StatisticsLeft", CStr(Me.Left))
+		End If
 	End Sub
 
 End Class

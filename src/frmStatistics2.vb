@@ -30,11 +30,14 @@ StatsLoadError:
 	End Sub
 	
 	''' <summary>
-	''' Saves position however the window closes, not only through BtnExit.
+	''' Saves position however the window closes, not only through BtnExit; a minimized window,
+	''' whose position is off the screen, keeps the position saved before.
 	''' </summary>
 	Private Sub FrmStatistics2_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 		Debug.Print(Me.Name & " form closed event")
-        SaveSetting("Astrotac Monitor", "settings", "Statistics2Top", Top)
-        SaveSetting("Astrotac Monitor", "settings", "Statistics2Left", Left)
+		If WindowState <> FormWindowState.Minimized Then
+			SaveSetting("Astrotac Monitor", "settings", "Statistics2Top", Top)
+			SaveSetting("Astrotac Monitor", "settings", "Statistics2Left", Left)
+		End If
 	End Sub
 End Class

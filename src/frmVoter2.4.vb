@@ -38,7 +38,7 @@ ErrorHandler:
 	''' </summary>
 	Private Sub SetPTT(ByRef PTTtype As Object, ByRef status As Object)
 		On Error GoTo ErrorHandler
-		Debug.Print("port4=" & port4 & " PTTtype=" + PTTtype + " status: " + status)
+		Debug.Print("port4=" & port4 & " PTTtype=" & PTTtype & " status: " & status)
 		If CDbl(port4) = 0 Then Exit Sub
 		Select Case status
 			Case "on"
@@ -91,8 +91,11 @@ ErrorHandler:
 
 	Private Sub SaveRegistry()
 		On Error GoTo ErrorHandler
-		SaveSetting("Astrotac Monitor", "settings", "FormTop2", CStr(Me.Top))
-		SaveSetting("Astrotac Monitor", "settings", "FormLeft2", CStr(Me.Left))
+		' A minimized window is off the screen, so its position is not saved.
+		If Me.WindowState <> FormWindowState.Minimized Then
+			SaveSetting("Astrotac Monitor", "settings", "FormTop2", CStr(Me.Top))
+			SaveSetting("Astrotac Monitor", "settings", "FormLeft2", CStr(Me.Left))
+		End If
 		' Mode 0 stores raw counts. Mode 1 stores percentages with a total of 100, so the ratios
 		' stay the same: rtime 30 of 120 is stored as 25 of 100, still 25%.
 		Select Case softstat
@@ -127,8 +130,11 @@ ErrorHandler:
 			SerialPort2.Close()
 		End If
 		Exit Sub
+		' The error is shown, then the routine goes on with the next statement, so a failed write
+		' of "exit" still closes both ports.
 ErrorHandler:
 		MsgBox("vb.NET runtime error (ClosePorts2): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
+		Resume Next
 	End Sub
 
 	Private Sub FillStat()

@@ -107,6 +107,10 @@ Public Class MainWindowTests
                 Assert.StartsWith("Enter new statistics interval", box.Text)
                 Assert.Equal("250", GetSetting("Astrotac Monitor", "settings", "statinterval"))
                 Assert.Equal(250, main.TmrStatistics.Interval)
+                box = New BoxAnswer(DialogResult.OK, "1,000")
+                main.MnuSetStatInterval.PerformClick()
+                Assert.Equal("1000", GetSetting("Astrotac Monitor", "settings", "statinterval"))
+                Assert.Equal(1000, main.TmrStatistics.Interval)
             End Sub)
     End Sub
 
