@@ -103,13 +103,13 @@ err1:
     End Sub
 
     ''' <summary>
-    ''' Sends the opposite of the state held in fv_Renamed. The array is not changed here, so it
+    ''' Sends the opposite of the state held in fv. The array is not changed here, so it
     ''' must be kept current elsewhere or the next call repeats the same command.
     ''' </summary>
     Private Sub ForceVoteOnOff(ByVal s As Integer)
         On Error GoTo err1
-        Debug.Print("fv_Renamed(" & s.ToString & ")=" & fv_Renamed(s))
-        Select Case fv_Renamed(s)
+        Debug.Print("fv(" & s.ToString & ")=" & fv(s))
+        Select Case fv(s)
             Case True
                 Debug.Print("force vote on, turning off " & s)
                 ' "lcm on" goes first, and the 100 ms pause lets the unit take it before the site

@@ -165,14 +165,14 @@ Partial Friend Class FrmAstrotac_Monitor
 				Select Case Mid(result, 7 + lp3, 1)
 					''''If in sync
 					Case "6"
-						' Status "6" clears both shapes and the fv_Renamed and sd flags, but
+						' Status "6" clears both shapes and the fv and sd flags, but
 						' leaves rxon as it was.
 						CType(Me.Controls("ShpVoter1Site" & lp3.ToString), OvalShape).FillColor = Me.BackColor
 						CType(Me.Controls("ShpVoter1RX" & lp3.ToString), OvalShape).FillColor = Me.BackColor
 						' The "chkv1s" & n & "d" check box mirrors sd for that site. Only status
 						' "b" checks it; every other listed status unchecks it.
 						CType(FrmControls.Controls.Item("chkv1s" & lp3.ToString & "d"), CheckBox).Checked = False
-						fv_Renamed(lp3) = False
+						fv(lp3) = False
 						sd(lp3) = False
 					Case "1"
 						''''Cancel Rx on
@@ -541,7 +541,7 @@ Partial Friend Class FrmAstrotac_Monitor
 			'UPGRADE_WARNING: Couldn't resolve default property of object Result. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 			Select Case Mid(result, 8, 2)
 				' "00" is the only FV value that clears forced state. It resets all sixteen
-				' shapes, radio buttons and fv_Renamed entries and turns fvon off.
+				' shapes, radio buttons and fv entries and turns fvon off.
 				Case "00"
 					For lp2 = 1 To 16
 						CType(Me.Controls("ShpVoter1Site" & LTrim(Str(lp2))), OvalShape).FillColor = Me.BackColor
@@ -549,90 +549,90 @@ Partial Friend Class FrmAstrotac_Monitor
 						' panel matches this screen.
 						CType(FrmControls.Controls.Item("optv1s" & LTrim(Str(lp2))), RadioButton).Checked = False
 						fvon = False ''''Means this site is not aktive
-						fv_Renamed(lp2) = False ''''Means this site is not aktive
+						fv(lp2) = False ''''Means this site is not aktive
 					Next lp2
 				Case "01"
-					' A site number sets only that site. The other sites' fv_Renamed entries and
+					' A site number sets only that site. The other sites' fv entries and
 					' shapes stay as they were until a "00" line arrives.
 					ShpVoter1Site1.FillColor = System.Drawing.Color.Magenta
 					CType(FrmControls.Controls.Item("optv1s1"), RadioButton).Checked = True
 					fvon = True ''''Means this site is  aktive
-					fv_Renamed(1) = True ''''Means this site is  aktive
+					fv(1) = True ''''Means this site is  aktive
 				Case "02"
 					ShpVoter1Site2.FillColor = System.Drawing.Color.Magenta
 					CType(FrmControls.Controls.Item("optv1s2"), RadioButton).Checked = True
 					fvon = True ''''Means this site is aktive
-					fv_Renamed(2) = True ''''Means this site is aktive
+					fv(2) = True ''''Means this site is aktive
 				Case "03"
 					ShpVoter1Site3.FillColor = System.Drawing.Color.Magenta
 					CType(FrmControls.Controls.Item("optv1s3"), RadioButton).Checked = True
 					fvon = True ''''Means this site is aktive
-					fv_Renamed(3) = True ''''Means this site is aktive
+					fv(3) = True ''''Means this site is aktive
 				Case "04"
 					ShpVoter1Site4.FillColor = System.Drawing.Color.Magenta
 					CType(FrmControls.Controls.Item("optv1s4"), RadioButton).Checked = True
 					fvon = True ''''Means this site is aktive
-					fv_Renamed(4) = True ''''Means this site is aktive
+					fv(4) = True ''''Means this site is aktive
 				Case "05"
 					ShpVoter1Site5.FillColor = System.Drawing.Color.Magenta
 					CType(FrmControls.Controls.Item("optv1s5"), RadioButton).Checked = True
 					fvon = True ''''Means this site is aktive
-					fv_Renamed(5) = True ''''Means this site is aktive
+					fv(5) = True ''''Means this site is aktive
 				Case "06"
 					ShpVoter1Site6.FillColor = System.Drawing.Color.Magenta
 					CType(FrmControls.Controls.Item("optv1s6"), RadioButton).Checked = True
 					fvon = True ''''Means this site is aktive
-					fv_Renamed(6) = True ''''Means this site is aktive
+					fv(6) = True ''''Means this site is aktive
 				Case "07"
 					ShpVoter1Site7.FillColor = System.Drawing.Color.Magenta
 					CType(FrmControls.Controls.Item("optv1s7"), RadioButton).Checked = True
 					fvon = True ''''Means this site is aktive
-					fv_Renamed(7) = True ''''Means this site is aktive
+					fv(7) = True ''''Means this site is aktive
 				Case "08"
 					ShpVoter1Site8.FillColor = System.Drawing.Color.Magenta
 					CType(FrmControls.Controls.Item("optv1s8"), RadioButton).Checked = True
 					fvon = True ''''Means this site is aktive
-					fv_Renamed(8) = True ''''Means this site is aktive
+					fv(8) = True ''''Means this site is aktive
 				Case "09"
 					ShpVoter1Site9.FillColor = System.Drawing.Color.Magenta
 					CType(FrmControls.Controls.Item("optv1s9"), RadioButton).Checked = True
 					fvon = True ''''Means this site is aktive
-					fv_Renamed(9) = True ''''Means this site is aktive
+					fv(9) = True ''''Means this site is aktive
 				Case "10"
 					ShpVoter1Site10.FillColor = System.Drawing.Color.Magenta
 					CType(FrmControls.Controls.Item("optv1s10"), RadioButton).Checked = True
 					fvon = True ''''Means this site is aktive
-					fv_Renamed(10) = True ''''Means this site is aktive
+					fv(10) = True ''''Means this site is aktive
 				Case "11"
 					ShpVoter1Site11.FillColor = System.Drawing.Color.Magenta
 					CType(FrmControls.Controls.Item("optv1s11"), RadioButton).Checked = True
 					fvon = True ''''Means this site is aktive
-					fv_Renamed(11) = True ''''Means this site is aktive
+					fv(11) = True ''''Means this site is aktive
 				Case "12"
 					ShpVoter1Site12.FillColor = System.Drawing.Color.Magenta
 					CType(FrmControls.Controls.Item("optv1s12"), RadioButton).Checked = True
 					fvon = True ''''Means this site is aktive
-					fv_Renamed(12) = True ''''Means this site is aktive
+					fv(12) = True ''''Means this site is aktive
 				Case "13"
 					ShpVoter1Site13.FillColor = System.Drawing.Color.Magenta
 					CType(FrmControls.Controls.Item("optv1s13"), RadioButton).Checked = True
 					fvon = True ''''Means this site is aktive
-					fv_Renamed(13) = True ''''Means this site is aktive
+					fv(13) = True ''''Means this site is aktive
 				Case "14"
 					ShpVoter1Site14.FillColor = System.Drawing.Color.Magenta
 					CType(FrmControls.Controls.Item("optv1s14"), RadioButton).Checked = True
 					fvon = True ''''Means this site is aktive
-					fv_Renamed(14) = True ''''Means this site is aktive
+					fv(14) = True ''''Means this site is aktive
 				Case "15"
 					ShpVoter1Site15.FillColor = System.Drawing.Color.Magenta
 					CType(FrmControls.Controls.Item("optv1s15"), RadioButton).Checked = True
 					fvon = True ''''Means this site is aktive
-					fv_Renamed(15) = True ''''Means this site is aktive
+					fv(15) = True ''''Means this site is aktive
 				Case "16"
 					ShpVoter1Site16.FillColor = System.Drawing.Color.Magenta
 					CType(FrmControls.Controls.Item("optv1s16"), RadioButton).Checked = True
 					fvon = True ''''Means this site is aktive
-					fv_Renamed(16) = True ''''Means this site is aktive
+					fv(16) = True ''''Means this site is aktive
 			End Select
 		End If
 		

@@ -63,7 +63,7 @@ Partial Friend Class FrmAstrotac_Monitor
     Private rxon(16) As Short
     Private softstat As Short
     Private sd(16) As Boolean
-    Private fv_Renamed(16) As Boolean
+    Private fv(16) As Boolean
     Public rdays As Short
     Public rhours As Short
     Public rminutes As Short

@@ -9,10 +9,10 @@ Partial Friend Class FrmVoter2
     Private Sub ForceVoteOnOff(ByVal s As Integer)
         'xxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxx
         On Error GoTo err_ForceVoteOnOff_Voter2
-        Debug.Print("fv_Renamed(" & s.ToString & ")=" & fv_Renamed(s))
+        Debug.Print("fv(" & s.ToString & ")=" & fv(s))
         ' Sends the opposite of the stored state: False sends "on", True sends "off". The array is
         ' not changed here, so two calls without an update send the same command twice.
-        Select Case fv_Renamed(s)
+        Select Case fv(s)
             Case False
                 Debug.Print("force vote off, turning on " & s)
                 ' Each command is preceded by "lcm on" and a 100 ms pause; keep this order in both

@@ -119,7 +119,7 @@ Partial Friend Class FrmVoter2
 						CType(Me.Controls("ShpVoter1RX" & lp3.ToString), OvalShape).FillColor = Me.BackColor
 						
 						CType(FrmControls2.Controls("chkv1s" & lp3.ToString & "d"), System.Windows.Forms.CheckBox).Checked = False
-						fv_Renamed(lp3) = False
+						fv(lp3) = False
 						sd(lp3) = False
 					Case "1"
 						CType(Me.Controls("ShpVoter1RX" & lp3.ToString), OvalShape).FillColor = Color.Yellow
@@ -478,97 +478,97 @@ Partial Friend Class FrmVoter2
 			' gives "07".
 			Select Case Mid(result, 8, 2)
 				' "00" releases the lock: every lamp and radio button is cleared and every
-				' fv_Renamed entry is reset.
+				' fv entry is reset.
 				Case "00"
 					For lp2 = 1 To 16
 						CType(Me.Controls("ShpVoter1Site" & LTrim(Str(lp2))), OvalShape).FillColor = Me.BackColor
 						CType(FrmControls2.Controls("optv1s" & LTrim(Str(lp2))), System.Windows.Forms.RadioButton).Checked = False
 						fvon = False
-						fv_Renamed(lp2) = False
+						fv(lp2) = False
 					Next lp2
 				Case "01"
-					' A lock sets only the named site's flag and radio button. Other fv_Renamed
+					' A lock sets only the named site's flag and radio button. Other fv
 					' entries keep their values until a "00" reply.
 					ShpVoter1Site1.FillColor = Color.Magenta
 					
 					CType(FrmControls2.Controls("optv1s1"), System.Windows.Forms.RadioButton).Checked = True
 					fvon = True
-					fv_Renamed(1) = True
+					fv(1) = True
 				Case "02"
 					ShpVoter1Site2.FillColor = Color.Magenta
 					CType(FrmControls2.Controls("optv1s2"), System.Windows.Forms.RadioButton).Checked = True
 					fvon = True
-					fv_Renamed(2) = True
+					fv(2) = True
 				Case "03"
 					ShpVoter1Site3.FillColor = Color.Magenta
 					CType(FrmControls2.Controls("optv1s3"), System.Windows.Forms.RadioButton).Checked = True
 					fvon = True
-					fv_Renamed(3) = True
+					fv(3) = True
 				Case "04"
 					ShpVoter1Site4.FillColor = Color.Magenta
 					CType(FrmControls2.Controls("optv1s4"), System.Windows.Forms.RadioButton).Checked = True
 					fvon = True
-					fv_Renamed(4) = True
+					fv(4) = True
 				Case "05"
 					ShpVoter1Site5.FillColor = Color.Magenta
 					CType(FrmControls2.Controls("optv1s5"), System.Windows.Forms.RadioButton).Checked = True
 					fvon = True
-					fv_Renamed(5) = True
+					fv(5) = True
 				Case "06"
 					ShpVoter1Site6.FillColor = Color.Magenta
 					CType(FrmControls2.Controls("optv1s6"), System.Windows.Forms.RadioButton).Checked = True
 					fvon = True
-					fv_Renamed(6) = True
+					fv(6) = True
 				Case "07"
 					ShpVoter1Site7.FillColor = Color.Magenta
 					CType(FrmControls2.Controls("optv1s7"), System.Windows.Forms.RadioButton).Checked = True
 					fvon = True
-					fv_Renamed(7) = True
+					fv(7) = True
 				Case "08"
 					ShpVoter1Site8.FillColor = Color.Magenta
 					CType(FrmControls2.Controls("optv1s8"), System.Windows.Forms.RadioButton).Checked = True
 					fvon = True
-					fv_Renamed(8) = True
+					fv(8) = True
 				Case "09"
 					ShpVoter1Site9.FillColor = Color.Magenta
 					CType(FrmControls2.Controls("optv1s9"), System.Windows.Forms.RadioButton).Checked = True
 					fvon = True
-					fv_Renamed(9) = True
+					fv(9) = True
 				Case "10"
 					ShpVoter1Site10.FillColor = Color.Magenta
 					CType(FrmControls2.Controls("optv1s10"), System.Windows.Forms.RadioButton).Checked = True
 					fvon = True
-					fv_Renamed(10) = True
+					fv(10) = True
 				Case "11"
 					ShpVoter1Site11.FillColor = Color.Magenta
 					CType(FrmControls2.Controls("optv1s11"), System.Windows.Forms.RadioButton).Checked = True
 					fvon = True
-					fv_Renamed(11) = True
+					fv(11) = True
 				Case "12"
 					ShpVoter1Site12.FillColor = Color.Magenta
 					CType(FrmControls2.Controls("optv1s12"), System.Windows.Forms.RadioButton).Checked = True
 					fvon = True
-					fv_Renamed(12) = True
+					fv(12) = True
 				Case "13"
 					ShpVoter1Site13.FillColor = Color.Magenta
 					CType(FrmControls2.Controls("optv1s13"), System.Windows.Forms.RadioButton).Checked = True
 					fvon = True
-					fv_Renamed(13) = True
+					fv(13) = True
 				Case "14"
 					ShpVoter1Site14.FillColor = Color.Magenta
 					CType(FrmControls2.Controls("optv1s14"), System.Windows.Forms.RadioButton).Checked = True
 					fvon = True
-					fv_Renamed(14) = True
+					fv(14) = True
 				Case "15"
 					ShpVoter1Site15.FillColor = Color.Magenta
 					CType(FrmControls2.Controls("optv1s15"), System.Windows.Forms.RadioButton).Checked = True
 					fvon = True
-					fv_Renamed(15) = True
+					fv(15) = True
 				Case "16"
 					ShpVoter1Site16.FillColor = Color.Magenta
 					CType(FrmControls2.Controls("optv1s16"), System.Windows.Forms.RadioButton).Checked = True
 					fvon = True
-					fv_Renamed(16) = True
+					fv(16) = True
 			End Select
 		End If
 		Exit Sub

@@ -140,7 +140,7 @@ Partial Friend Class FrmVoter2
 	
 	
 	Dim sd(16) As Boolean
-	Dim fv_Renamed(16) As Boolean
+	Dim fv(16) As Boolean
 	
 	''' <summary>
 	''' Short holds at most 32767, so these day, hour, minute and second counters overflow if a
