@@ -7,7 +7,7 @@ Partial Friend Class FrmVoter2
 
 		' Any error jumps to the handler and skips the rest of Load. A failed port open therefore
 		' also skips autoconnect.
-		On Error GoTo err_Renamed
+		On Error GoTo ErrorHandler
 
 		ptttype = Val(GetSetting("Astrotac Monitor", "settings", "ptttype", "0"))
 		softstat = GetSetting("Astrotac Monitor", "settings", "softstat", "0")
@@ -176,7 +176,7 @@ Partial Friend Class FrmVoter2
 
 		Exit Sub
 
-err_Renamed:
+ErrorHandler:
 		' Error 57, which a port that does not exist raises, and the access error of a port that is
 		' in use are handled as a wrong port choice: a prompt is shown and the indicator turns red.
 		' Every other error shows its number and text.
@@ -191,7 +191,7 @@ err_Renamed:
 
 	Private Sub FrmVoter2_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
 
-		On Error GoTo err_Renamed
+		On Error GoTo ErrorHandler
 
 		System.Diagnostics.Debug.Print(Me.Name & " form closed event")
 
@@ -207,13 +207,13 @@ err_Renamed:
 
 		Exit Sub
 
-err_Renamed:
+ErrorHandler:
 		MsgBox("vb.NET runtime error (frmVoter2.Unload): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
 	End Sub
 
 	Private Sub TmrDisconnected_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TmrDisconnected.Tick
 
-		On Error GoTo err_Renamed
+		On Error GoTo ErrorHandler
 
 		' A tick that finds connected = 1 clears it. The indicator turns red on the next tick
 		' unless connected has been set to 1 again in between.
@@ -226,7 +226,7 @@ err_Renamed:
 
 		Exit Sub
 
-err_Renamed:
+ErrorHandler:
 		MsgBox("vb.NET runtime error (tmrDisconnected2.Timer): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
 	End Sub
 
@@ -235,7 +235,7 @@ err_Renamed:
 		Dim z As TimeSpan
 		Dim value As String
 
-		On Error GoTo err_Renamed
+		On Error GoTo ErrorHandler
 
 		' Each tick adds one second to the run time. The carries run seconds, then minutes, then
 		' hours, so one tick can roll 23:59:59 over into the next day.
@@ -271,7 +271,7 @@ err_Renamed:
 
 		Exit Sub
 
-err_Renamed:
+ErrorHandler:
 		MsgBox("vb.NET runtime error (tmrRunTime.Timer2): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
 	End Sub
 
@@ -279,7 +279,7 @@ err_Renamed:
 		Dim j As Short
 		Dim stationtime As Short
 
-		On Error GoTo err_Renamed
+		On Error GoTo ErrorHandler
 
 		stationtime = 1
 		' With no site voted, the method returns before rtime and allrxtime are counted. Vote time
@@ -333,7 +333,7 @@ err_Renamed:
 
 		Exit Sub
 
-err_Renamed:
+ErrorHandler:
 		MsgBox("vb.NET runtime error (tmrStatistics.Timer2): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
 	End Sub
 
@@ -341,7 +341,7 @@ err_Renamed:
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Dim somebyte As String
 
-		On Error GoTo err_Renamed
+		On Error GoTo ErrorHandler
 
 		' Each typed key is sent to the device as one character, and only while SerialPort1 is
 		' open.
@@ -353,7 +353,7 @@ err_Renamed:
 		' After an error message, control still falls through to skip, so the key is passed on to
 		' the box in both cases.
 		GoTo skip
-err_Renamed:
+ErrorHandler:
 		MsgBox("vb.NET runtime error (txtVoterOutput_2.Keypress): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
 skip:
 		eventArgs.KeyChar = Chr(KeyAscii)
@@ -369,7 +369,7 @@ skip:
 	Private Sub SerialPort1_DataReceived(sender As Object, e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived
 		Dim length As Short
 
-		On Error GoTo err_Renamed
+		On Error GoTo ErrorHandler
 		rxdata = SerialPort1.ReadExisting
 		length = Len(rxdata)
 		With Me
@@ -400,7 +400,7 @@ skip:
 
 		Exit Sub
 
-err_Renamed:
+ErrorHandler:
 		MsgBox("vb.NET runtime error (SerialPort1.DataReceived_voter2): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
 	End Sub
 

@@ -128,7 +128,7 @@ Partial Friend Class FrmVoter2
 
         ' Any error raised by EnableDisable jumps to the label below and is shown to the operator
         ' instead of leaving the event handler.
-        On Error GoTo UIError_Renamed
+        On Error GoTo UIError
         ' The number passed is the receiver number in the shape name, 1 to 16. The other fifteen
         ' receiver handlers follow the same pattern.
         EnableDisable(1)
@@ -136,164 +136,164 @@ Partial Friend Class FrmVoter2
         ' Without this exit the normal path would fall through into the label and show a message
         ' box with error number 0.
         Exit Sub
-UIError_Renamed:
+UIError:
         ' The message names the clicked shape so the operator can tell which receiver failed.
         MsgBox("vb.NET runtime error (ShpVoter1RX1.Click_voter2): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1RX2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1RX2.Click
 
-        On Error GoTo UIError_Renamed
+        On Error GoTo UIError
         EnableDisable(2)
 
         Exit Sub
-UIError_Renamed:
+UIError:
         MsgBox("vb.NET runtime error (ShpVoter1RX2.Click_voter2): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1RX3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1RX3.Click
 
-        On Error GoTo UIError_Renamed
+        On Error GoTo UIError
         EnableDisable(3)
 
         Exit Sub
-UIError_Renamed:
+UIError:
         MsgBox("vb.NET runtime error (ShpVoter1RX3.Click_voter2): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1RX4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1RX4.Click
 
-        On Error GoTo UIError_Renamed
+        On Error GoTo UIError
         EnableDisable(4)
 
         Exit Sub
-UIError_Renamed:
+UIError:
         MsgBox("vb.NET runtime error (ShpVoter1RX4.Click_voter2): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1RX5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1RX5.Click
 
-        On Error GoTo UIError_Renamed
+        On Error GoTo UIError
         EnableDisable(5)
 
         Exit Sub
-UIError_Renamed:
+UIError:
         MsgBox("vb.NET runtime error (ShpVoter1RX5.Click_voter2): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1RX6_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1RX6.Click
 
-        On Error GoTo UIError_Renamed
+        On Error GoTo UIError
         EnableDisable(6)
 
         Exit Sub
-UIError_Renamed:
+UIError:
         MsgBox("vb.NET runtime error (ShpVoter1RX6.Click_voter2): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1RX7_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1RX7.Click
 
-        On Error GoTo UIError_Renamed
+        On Error GoTo UIError
         EnableDisable(7)
 
         Exit Sub
-UIError_Renamed:
+UIError:
         MsgBox("vb.NET runtime error (ShpVoter1RX7.Click_voter2): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1RX8_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1RX8.Click
 
-        On Error GoTo UIError_Renamed
+        On Error GoTo UIError
         EnableDisable(8)
 
         Exit Sub
-UIError_Renamed:
+UIError:
         MsgBox("vb.NET runtime error (ShpVoter1RX8.Click_voter2): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1RX9_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1RX9.Click
 
-        On Error GoTo UIError_Renamed
+        On Error GoTo UIError
         EnableDisable(9)
 
         Exit Sub
-UIError_Renamed:
+UIError:
         MsgBox("vb.NET runtime error (ShpVoter1RX9.Click_voter2): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1RX10_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1RX10.Click
 
-        On Error GoTo UIError_Renamed
+        On Error GoTo UIError
         EnableDisable(10)
 
         Exit Sub
-UIError_Renamed:
+UIError:
         MsgBox("vb.NET runtime error (ShpVoter1RX10.Click_voter2): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1RX11_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1RX11.Click
 
-        On Error GoTo UIError_Renamed
+        On Error GoTo UIError
         EnableDisable(11)
 
         Exit Sub
-UIError_Renamed:
+UIError:
         MsgBox("vb.NET runtime error (ShpVoter1RX11.Click_voter2): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1RX12_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1RX12.Click
 
-        On Error GoTo UIError_Renamed
+        On Error GoTo UIError
         EnableDisable(12)
 
         Exit Sub
-UIError_Renamed:
+UIError:
         MsgBox("vb.NET runtime error (ShpVoter1RX12.Click_voter2): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1RX13_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1RX13.Click
 
-        On Error GoTo UIError_Renamed
+        On Error GoTo UIError
         EnableDisable(13)
 
         Exit Sub
-UIError_Renamed:
+UIError:
         MsgBox("vb.NET runtime error (ShpVoter1RX13.Click_voter2): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1RX14_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1RX14.Click
 
-        On Error GoTo UIError_Renamed
+        On Error GoTo UIError
         EnableDisable(14)
 
         Exit Sub
-UIError_Renamed:
+UIError:
         MsgBox("vb.NET runtime error (ShpVoter1RX14.Click_voter2): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1RX15_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1RX15.Click
 
-        On Error GoTo UIError_Renamed
+        On Error GoTo UIError
         EnableDisable(15)
 
         Exit Sub
-UIError_Renamed:
+UIError:
         MsgBox("vb.NET runtime error (ShpVoter1RX15.Click_voter2): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1RX16_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1RX16.Click
 
-        On Error GoTo UIError_Renamed
+        On Error GoTo UIError
         EnableDisable(16)
 
         Exit Sub
-UIError_Renamed:
+UIError:
         MsgBox("vb.NET runtime error (ShpVoter1RX16.Click_voter2): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1Site1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site1.Click
 
-        On Error GoTo UIError_Renamed
+        On Error GoTo UIError
 
         ' The site number comes from the shape name; each of the sixteen site shapes has its own
         ' click handler in this form.
@@ -301,172 +301,172 @@ UIError_Renamed:
         ' As in the receiver handlers, this keeps a successful call from reaching the message box.
         Exit Sub
 
-UIError_Renamed:
+UIError:
         MsgBox("vb.NET runtime error (ShpVoter1Site1.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1Site2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site2.Click
 
-        On Error GoTo UIError_Renamed
+        On Error GoTo UIError
 
         ForceVoteOnOff(2)
         Exit Sub
 
-UIError_Renamed:
+UIError:
         MsgBox("vb.NET runtime error (ShpVoter1Site2.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1Site3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site3.Click
 
-        On Error GoTo UIError_Renamed
+        On Error GoTo UIError
 
         ForceVoteOnOff(3)
         Exit Sub
 
-UIError_Renamed:
+UIError:
         MsgBox("vb.NET runtime error (ShpVoter1Site3.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1Site4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site4.Click
 
-        On Error GoTo UIError_Renamed
+        On Error GoTo UIError
 
         ForceVoteOnOff(4)
         Exit Sub
 
-UIError_Renamed:
+UIError:
         MsgBox("vb.NET runtime error (ShpVoter1Site4.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1Site5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site5.Click
 
-        On Error GoTo UIError_Renamed
+        On Error GoTo UIError
 
         ForceVoteOnOff(5)
         Exit Sub
 
-UIError_Renamed:
+UIError:
         MsgBox("vb.NET runtime error (ShpVoter1Site5.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1Site6_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site6.Click
 
-        On Error GoTo UIError_Renamed
+        On Error GoTo UIError
 
         ForceVoteOnOff(6)
         Exit Sub
 
-UIError_Renamed:
+UIError:
         MsgBox("vb.NET runtime error (ShpVoter1Site6.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1Site7_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site7.Click
 
-        On Error GoTo UIError_Renamed
+        On Error GoTo UIError
 
         ForceVoteOnOff(7)
         Exit Sub
 
-UIError_Renamed:
+UIError:
         MsgBox("vb.NET runtime error (ShpVoter1Site7.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1Site8_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site8.Click
 
-        On Error GoTo UIError_Renamed
+        On Error GoTo UIError
 
         ForceVoteOnOff(8)
         Exit Sub
 
-UIError_Renamed:
+UIError:
         MsgBox("vb.NET runtime error (ShpVoter1Site8.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1Site9_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site9.Click
 
-        On Error GoTo UIError_Renamed
+        On Error GoTo UIError
 
         ForceVoteOnOff(9)
         Exit Sub
 
-UIError_Renamed:
+UIError:
         MsgBox("vb.NET runtime error (ShpVoter1Site9.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1Site10_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site10.Click
 
-        On Error GoTo UIError_Renamed
+        On Error GoTo UIError
 
         ForceVoteOnOff(10)
         Exit Sub
 
-UIError_Renamed:
+UIError:
         MsgBox("vb.NET runtime error (ShpVoter1Site10.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1Site11_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site11.Click
 
-        On Error GoTo UIError_Renamed
+        On Error GoTo UIError
 
         ForceVoteOnOff(11)
         Exit Sub
 
-UIError_Renamed:
+UIError:
         MsgBox("vb.NET runtime error (ShpVoter1Site11.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1Site12_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site12.Click
 
-        On Error GoTo UIError_Renamed
+        On Error GoTo UIError
 
         ForceVoteOnOff(12)
         Exit Sub
 
-UIError_Renamed:
+UIError:
         MsgBox("vb.NET runtime error (ShpVoter1Site12.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1Site13_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site13.Click
 
-        On Error GoTo UIError_Renamed
+        On Error GoTo UIError
 
         ForceVoteOnOff(13)
         Exit Sub
 
-UIError_Renamed:
+UIError:
         MsgBox("vb.NET runtime error (ShpVoter1Site13.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1Site14_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site14.Click
 
-        On Error GoTo UIError_Renamed
+        On Error GoTo UIError
 
         ForceVoteOnOff(14)
         Exit Sub
 
-UIError_Renamed:
+UIError:
         MsgBox("vb.NET runtime error (ShpVoter1Site14.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1Site15_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site15.Click
 
-        On Error GoTo UIError_Renamed
+        On Error GoTo UIError
 
         ForceVoteOnOff(15)
         Exit Sub
 
-UIError_Renamed:
+UIError:
         MsgBox("vb.NET runtime error (ShpVoter1Site15.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1Site16_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site16.Click
 
-        On Error GoTo UIError_Renamed
+        On Error GoTo UIError
 
         ForceVoteOnOff(16)
         Exit Sub
 
-UIError_Renamed:
+UIError:
         MsgBox("vb.NET runtime error (ShpVoter1Site16.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 

@@ -42,7 +42,7 @@ err_ForceVoteOnOff_Voter2:
     'xxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxx
     Private Sub EnableDisable(ByVal s As Integer)
         'xxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxxx
-        On Error GoTo err_EnableDisable_Voter1
+        On Error GoTo err_EnableDisable_Voter2
         ' Same toggle rule as ForceVoteOnOff, but using sd: False sends "vdp nn on", True sends
         ' "vdp nn off".
         Select Case sd(s)
@@ -58,7 +58,7 @@ err_ForceVoteOnOff_Voter2:
                 SerialPort1.Write("vdp " & Format(s, "00") & " " & "off" & vbCr)
         End Select
         Exit Sub
-err_EnableDisable_Voter1:
+err_EnableDisable_Voter2:
         MsgBox("vb.NET runtime error (EnableDisable_Voter1): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 

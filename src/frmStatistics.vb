@@ -11,9 +11,10 @@ Friend Class FrmStatistics
 
 	Private Sub FrmStatistics_Load(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles MyBase.Load
 
-		On Error GoTo L0
+		On Error GoTo StatsLoadError
 
-		' A missing key gives "0", the screen's top-left; a non-numeric value jumps to L0.
+		' A missing key gives "0", the screen's top-left; a non-numeric value jumps to
+		' StatsLoadError.
 		Top = CInt(GetSetting("Astrotac Monitor", "settings", "StatisticsTop", "0"))
 		Left = CInt(GetSetting("Astrotac Monitor", "settings", "StatisticsLeft", "0"))
 		' Zero width and height are ignored; BoundsSpecified.Location applies only the position.
@@ -21,7 +22,7 @@ Friend Class FrmStatistics
 
 		Debug.Print(Name & " loaded successfully")
 		Exit Sub
-L0: 
+StatsLoadError:
 		MsgBox("vb.NET runtime error (frmStatistics.Load): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
 
 	End Sub
