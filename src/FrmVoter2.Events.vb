@@ -231,8 +231,8 @@ ErrorHandler:
 	End Sub
 
 	Private Sub TmrRunTime_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TmrRunTime.Tick
-		Dim y As TimeSpan
-		Dim z As TimeSpan
+		Dim runtime As TimeSpan
+		Dim votetime As TimeSpan
 		Dim value As String
 
 		On Error GoTo ErrorHandler
@@ -254,8 +254,8 @@ ErrorHandler:
 		End If
 		' Hours stay below 24, so the TimeSpan shows hh:mm:ss and the days are shown in front of
 		' it.
-		y = New TimeSpan(rhours, rminutes, rseconds)
-		txtRunTime.Text = Str(rdays) & " days " & y.ToString
+		runtime = New TimeSpan(rhours, rminutes, rseconds)
+		txtRunTime.Text = Str(rdays) & " days " & runtime.ToString
 		' This repeats the split done in Load. For example, 7200 ticks * 0.5 = 3600 s shows as 0
 		' days 01:00:00.
 		value = allrxtime * (statinterval / 1000)
@@ -266,8 +266,8 @@ ErrorHandler:
 		vhours = value Mod 24
 		value = (value - vhours) / 24
 		vdays = value
-		z = New TimeSpan(vhours, vminutes, vseconds)
-		txtVoteTime.Text = Str(vdays) & " days " & z.ToString
+		votetime = New TimeSpan(vhours, vminutes, vseconds)
+		txtVoteTime.Text = Str(vdays) & " days " & votetime.ToString
 
 		Exit Sub
 
