@@ -95,12 +95,11 @@ vb_er1:
 	Public Sub MnuViewReadMe_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MnuViewReadMe.Click
         On Error GoTo vb_er1
         Dim fname As String
-        Dim taskID As String
         'opens Notepad with the readme.txt file
         fname = My.Application.Info.DirectoryPath & "\readme.txt"
         ' A Shell failure, such as Notepad not starting, raises an error that is shown by the
         ' handler below. A missing readme file does not raise an error here.
-        taskID = Shell("notepad " & fname, AppWinStyle.NormalFocus)
+        Shell("notepad " & fname, AppWinStyle.NormalFocus)
 
         Exit Sub
 vb_er1:
@@ -112,11 +111,11 @@ vb_er1:
         'when autoconnect is 1, then the program will autoconnect to the voter at RunInit
         'when autoconnect is 0, it does not autoconnect
         Select Case autoconnect1
-            Case CStr(0) 'this means it is set to disable autoconnect and is off now
-                autoconnect1 = CStr(1) 'so set bot data value and menu to connect immediately
+            Case "0" 'this means it is set to disable autoconnect and is off now
+                autoconnect1 = "1" 'so set bot data value and menu to connect immediately
                 MnuVoter1Autoconnect.Checked = True
-            Case CStr(1) 'this means it is set to immediately connect at program startup
-                autoconnect1 = CStr(0)
+            Case "1" 'this means it is set to immediately connect at program startup
+                autoconnect1 = "0"
                 MnuVoter1Autoconnect.Checked = False
         End Select
 
@@ -131,11 +130,11 @@ vb_er1:
         'when autoconnect is 1, then the program will autoconnect to the voter at RunInit
         'when autoconnect is 0, it does not autoconnect
         Select Case autoconnect2
-            Case CStr(0) 'this means it is set to disable autoconnect and is off now
-                autoconnect2 = CStr(1) 'so set bot data value and menu to connect immediately
+            Case "0" 'this means it is set to disable autoconnect and is off now
+                autoconnect2 = "1" 'so set bot data value and menu to connect immediately
                 MnuVoter2Autoconnect.Checked = True
-            Case CStr(1) 'this means it is set to immediately connect at program startup
-                autoconnect2 = CStr(0)
+            Case "1" 'this means it is set to immediately connect at program startup
+                autoconnect2 = "0"
                 MnuVoter2Autoconnect.Checked = False
         End Select
 
@@ -275,13 +274,11 @@ vb_er1:
         ' vb_er1.
         Dim Keyascii As Short = Asc(eventArgs.KeyChar)
         On Error GoTo vb_er1
-        Dim value As String
         'when keys are pressed, send them to the serial port
         'this permits using the software to remotely control the voter
         'as long as the voterspeed baud rate is set correctly
         If SerialPort1.IsOpen Then
-            value = Chr(Keyascii)
-            SerialPort1.Write(value)
+            SerialPort1.Write(Chr(Keyascii))
         End If
 
         GoTo EventExitSub

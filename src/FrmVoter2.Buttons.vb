@@ -143,11 +143,11 @@ ErrorHandler:
 		For i = 1 To 16
 			' The controls are looked up by name, so each site 1 to 16 needs all three matching
 			' names. A missing one stops the loop in the error handler.
-			CObj(My.Forms.FrmStatistics2.Controls("lbls" & i & "name")).Text = CObj(Me.Controls("txtVoter1Site" & i)).Text
+			My.Forms.FrmStatistics2.Controls("lbls" & i & "name").Text = Me.Controls("txtVoter1Site" & i).Text
 			' Rounded to a whole percent, for example vtime 7 of allrxtime 40 gives 17.5, shown as
 			' 18%.
-			CObj(My.Forms.FrmStatistics2.Controls("txts" & i & "vote")).Text = Str(Math.Round(vtime(i) / allrxtime * 100, 0)) & "%"
-			CObj(My.Forms.FrmStatistics2.Controls("txts" & i & "rx")).Text = Str(Math.Round(rtime(i) / allrxtime * 100, 0)) & "%"
+			My.Forms.FrmStatistics2.Controls("txts" & i & "vote").Text = Str(Math.Round(vtime(i) / allrxtime * 100, 0)) & "%"
+			My.Forms.FrmStatistics2.Controls("txts" & i & "rx").Text = Str(Math.Round(rtime(i) / allrxtime * 100, 0)) & "%"
 		Next
 		Exit Sub
 ErrorHandler:

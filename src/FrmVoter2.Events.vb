@@ -154,14 +154,14 @@ Partial Friend Class FrmVoter2
 				SerialPort1.Close()
 			End If
 			' A stored "3" becomes "COM3".
-			SerialPort1.PortName = "COM" & CStr(CShort(port2))
+			SerialPort1.PortName = "COM" & CShort(port2)
 			SerialPort1.Open()
 		End If
 		If port4 <> 0 Then
 			If SerialPort2.IsOpen Then
 				SerialPort2.Close()
 			End If
-			SerialPort2.PortName = "COM" & CStr(CShort(port4))
+			SerialPort2.PortName = "COM" & CShort(port4)
 			SerialPort2.Open()
 		End If
 		' When autoconnect2 is 1, the connect button's handler runs as if it had been clicked. Any
@@ -339,15 +339,13 @@ ErrorHandler:
 
 	Private Sub TxtVoterOutput_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles TxtVoterOutput.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		Dim somebyte As String
 
 		On Error GoTo ErrorHandler
 
 		' Each typed key is sent to the device as one character, and only while SerialPort1 is
 		' open.
 		If SerialPort1.IsOpen Then
-			somebyte = CStr(Chr(KeyAscii))
-			SerialPort1.Write(somebyte)
+			SerialPort1.Write(Chr(KeyAscii))
 		End If
 
 		' After an error message, control still falls through to skip, so the key is passed on to
@@ -367,13 +365,10 @@ skip:
 	''' one event to the next, so a line split across reads comes out whole.
 	''' </summary>
 	Private Sub SerialPort1_DataReceived(sender As Object, e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived
-		Dim length As Short
-
 		On Error GoTo ErrorHandler
 		rxdata = SerialPort1.ReadExisting
-		length = Len(rxdata)
 		With Me
-			For i = 1 To length
+			For i = 1 To Len(rxdata)
 				c = Mid(rxdata, i, 1)
 				If c <> vbCr And c <> vbLf Then buffer = buffer & c
 				If c = vbCr Then

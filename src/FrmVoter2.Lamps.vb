@@ -138,7 +138,7 @@ Partial Friend Class FrmVoter2
         Exit Sub
 UIError:
         ' The message names the clicked shape so the operator can tell which receiver failed.
-        MsgBox("vb.NET runtime error (ShpVoter1RX1.Click_voter2): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+        MsgBox("vb.NET runtime error (ShpVoter1RX1.Click_voter2): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1RX2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1RX2.Click
@@ -148,7 +148,7 @@ UIError:
 
         Exit Sub
 UIError:
-        MsgBox("vb.NET runtime error (ShpVoter1RX2.Click_voter2): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+        MsgBox("vb.NET runtime error (ShpVoter1RX2.Click_voter2): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1RX3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1RX3.Click
@@ -158,7 +158,7 @@ UIError:
 
         Exit Sub
 UIError:
-        MsgBox("vb.NET runtime error (ShpVoter1RX3.Click_voter2): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+        MsgBox("vb.NET runtime error (ShpVoter1RX3.Click_voter2): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1RX4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1RX4.Click
@@ -168,7 +168,7 @@ UIError:
 
         Exit Sub
 UIError:
-        MsgBox("vb.NET runtime error (ShpVoter1RX4.Click_voter2): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+        MsgBox("vb.NET runtime error (ShpVoter1RX4.Click_voter2): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1RX5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1RX5.Click
@@ -178,7 +178,7 @@ UIError:
 
         Exit Sub
 UIError:
-        MsgBox("vb.NET runtime error (ShpVoter1RX5.Click_voter2): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+        MsgBox("vb.NET runtime error (ShpVoter1RX5.Click_voter2): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1RX6_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1RX6.Click
@@ -188,7 +188,7 @@ UIError:
 
         Exit Sub
 UIError:
-        MsgBox("vb.NET runtime error (ShpVoter1RX6.Click_voter2): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+        MsgBox("vb.NET runtime error (ShpVoter1RX6.Click_voter2): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1RX7_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1RX7.Click
@@ -198,7 +198,7 @@ UIError:
 
         Exit Sub
 UIError:
-        MsgBox("vb.NET runtime error (ShpVoter1RX7.Click_voter2): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+        MsgBox("vb.NET runtime error (ShpVoter1RX7.Click_voter2): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1RX8_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1RX8.Click
@@ -208,7 +208,7 @@ UIError:
 
         Exit Sub
 UIError:
-        MsgBox("vb.NET runtime error (ShpVoter1RX8.Click_voter2): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+        MsgBox("vb.NET runtime error (ShpVoter1RX8.Click_voter2): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1RX9_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1RX9.Click
@@ -218,7 +218,7 @@ UIError:
 
         Exit Sub
 UIError:
-        MsgBox("vb.NET runtime error (ShpVoter1RX9.Click_voter2): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+        MsgBox("vb.NET runtime error (ShpVoter1RX9.Click_voter2): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1RX10_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1RX10.Click
@@ -228,7 +228,7 @@ UIError:
 
         Exit Sub
 UIError:
-        MsgBox("vb.NET runtime error (ShpVoter1RX10.Click_voter2): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+        MsgBox("vb.NET runtime error (ShpVoter1RX10.Click_voter2): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1RX11_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1RX11.Click
@@ -238,7 +238,7 @@ UIError:
 
         Exit Sub
 UIError:
-        MsgBox("vb.NET runtime error (ShpVoter1RX11.Click_voter2): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+        MsgBox("vb.NET runtime error (ShpVoter1RX11.Click_voter2): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1RX12_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1RX12.Click
@@ -248,7 +248,7 @@ UIError:
 
         Exit Sub
 UIError:
-        MsgBox("vb.NET runtime error (ShpVoter1RX12.Click_voter2): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+        MsgBox("vb.NET runtime error (ShpVoter1RX12.Click_voter2): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1RX13_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1RX13.Click
@@ -258,7 +258,7 @@ UIError:
 
         Exit Sub
 UIError:
-        MsgBox("vb.NET runtime error (ShpVoter1RX13.Click_voter2): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+        MsgBox("vb.NET runtime error (ShpVoter1RX13.Click_voter2): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1RX14_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1RX14.Click
@@ -268,7 +268,7 @@ UIError:
 
         Exit Sub
 UIError:
-        MsgBox("vb.NET runtime error (ShpVoter1RX14.Click_voter2): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+        MsgBox("vb.NET runtime error (ShpVoter1RX14.Click_voter2): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1RX15_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1RX15.Click
@@ -278,7 +278,7 @@ UIError:
 
         Exit Sub
 UIError:
-        MsgBox("vb.NET runtime error (ShpVoter1RX15.Click_voter2): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+        MsgBox("vb.NET runtime error (ShpVoter1RX15.Click_voter2): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1RX16_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1RX16.Click
@@ -288,7 +288,7 @@ UIError:
 
         Exit Sub
 UIError:
-        MsgBox("vb.NET runtime error (ShpVoter1RX16.Click_voter2): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+        MsgBox("vb.NET runtime error (ShpVoter1RX16.Click_voter2): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1Site1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site1.Click
@@ -302,7 +302,7 @@ UIError:
         Exit Sub
 
 UIError:
-        MsgBox("vb.NET runtime error (ShpVoter1Site1.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+        MsgBox("vb.NET runtime error (ShpVoter1Site1.Click): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1Site2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site2.Click
@@ -313,7 +313,7 @@ UIError:
         Exit Sub
 
 UIError:
-        MsgBox("vb.NET runtime error (ShpVoter1Site2.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+        MsgBox("vb.NET runtime error (ShpVoter1Site2.Click): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1Site3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site3.Click
@@ -324,7 +324,7 @@ UIError:
         Exit Sub
 
 UIError:
-        MsgBox("vb.NET runtime error (ShpVoter1Site3.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+        MsgBox("vb.NET runtime error (ShpVoter1Site3.Click): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1Site4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site4.Click
@@ -335,7 +335,7 @@ UIError:
         Exit Sub
 
 UIError:
-        MsgBox("vb.NET runtime error (ShpVoter1Site4.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+        MsgBox("vb.NET runtime error (ShpVoter1Site4.Click): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1Site5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site5.Click
@@ -346,7 +346,7 @@ UIError:
         Exit Sub
 
 UIError:
-        MsgBox("vb.NET runtime error (ShpVoter1Site5.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+        MsgBox("vb.NET runtime error (ShpVoter1Site5.Click): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1Site6_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site6.Click
@@ -357,7 +357,7 @@ UIError:
         Exit Sub
 
 UIError:
-        MsgBox("vb.NET runtime error (ShpVoter1Site6.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+        MsgBox("vb.NET runtime error (ShpVoter1Site6.Click): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1Site7_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site7.Click
@@ -368,7 +368,7 @@ UIError:
         Exit Sub
 
 UIError:
-        MsgBox("vb.NET runtime error (ShpVoter1Site7.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+        MsgBox("vb.NET runtime error (ShpVoter1Site7.Click): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1Site8_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site8.Click
@@ -379,7 +379,7 @@ UIError:
         Exit Sub
 
 UIError:
-        MsgBox("vb.NET runtime error (ShpVoter1Site8.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+        MsgBox("vb.NET runtime error (ShpVoter1Site8.Click): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1Site9_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site9.Click
@@ -390,7 +390,7 @@ UIError:
         Exit Sub
 
 UIError:
-        MsgBox("vb.NET runtime error (ShpVoter1Site9.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+        MsgBox("vb.NET runtime error (ShpVoter1Site9.Click): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1Site10_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site10.Click
@@ -401,7 +401,7 @@ UIError:
         Exit Sub
 
 UIError:
-        MsgBox("vb.NET runtime error (ShpVoter1Site10.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+        MsgBox("vb.NET runtime error (ShpVoter1Site10.Click): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1Site11_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site11.Click
@@ -412,7 +412,7 @@ UIError:
         Exit Sub
 
 UIError:
-        MsgBox("vb.NET runtime error (ShpVoter1Site11.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+        MsgBox("vb.NET runtime error (ShpVoter1Site11.Click): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1Site12_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site12.Click
@@ -423,7 +423,7 @@ UIError:
         Exit Sub
 
 UIError:
-        MsgBox("vb.NET runtime error (ShpVoter1Site12.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+        MsgBox("vb.NET runtime error (ShpVoter1Site12.Click): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1Site13_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site13.Click
@@ -434,7 +434,7 @@ UIError:
         Exit Sub
 
 UIError:
-        MsgBox("vb.NET runtime error (ShpVoter1Site13.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+        MsgBox("vb.NET runtime error (ShpVoter1Site13.Click): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1Site14_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site14.Click
@@ -445,7 +445,7 @@ UIError:
         Exit Sub
 
 UIError:
-        MsgBox("vb.NET runtime error (ShpVoter1Site14.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+        MsgBox("vb.NET runtime error (ShpVoter1Site14.Click): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1Site15_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site15.Click
@@ -456,7 +456,7 @@ UIError:
         Exit Sub
 
 UIError:
-        MsgBox("vb.NET runtime error (ShpVoter1Site15.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+        MsgBox("vb.NET runtime error (ShpVoter1Site15.Click): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
     Private Sub ShpVoter1Site16_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ShpVoter1Site16.Click
@@ -467,7 +467,7 @@ UIError:
         Exit Sub
 
 UIError:
-        MsgBox("vb.NET runtime error (ShpVoter1Site16.Click): " & CStr(Err.Number) & " - " & Err.Description, MsgBoxStyle.Information)
+        MsgBox("vb.NET runtime error (ShpVoter1Site16.Click): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
 End Class

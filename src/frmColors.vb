@@ -23,7 +23,7 @@ Friend Class frmColors
 		Debug.Print(Me.Name & " loaded successfully")
 		Exit Sub
 vbHandler: 
-		MsgBox("vb.NET runtime error (" & "frmColors.Load" & "): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
+		MsgBox("vb.NET runtime error (frmColors.Load): " & Err.Number & " - " & Err.Description, MsgBoxStyle.Information)
 	End Sub
 	
 	Private Sub frmColors_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
