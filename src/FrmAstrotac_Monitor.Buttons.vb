@@ -68,10 +68,10 @@ err1:
     Private Sub ClosePorts()
         On Error GoTo err1
         If SerialPort1.IsOpen Then
-            shpConnected.FillColor = ColorTranslator.FromOle(-2147483633)
+            shpConnected.FillColor = SystemColors.Control
             ' Tells the unit to leave its session before the port closes, and only while the port
             ' is still open.
-            SerialPort1.Write("exit" & Chr(13) & Chr(10))
+            SerialPort1.Write("exit" & vbCrLf)
             SerialPort1.Close()
         End If
         If SerialPort2.IsOpen Then
@@ -114,17 +114,17 @@ err1:
                 Debug.Print("force vote on, turning off " & s)
                 ' "lcm on" goes first, and the 100 ms pause lets the unit take it before the site
                 ' command. DoEvents keeps the form responding during the wait.
-                SerialPort1.Write("lcm on" & Chr(13))
+                SerialPort1.Write("lcm on" & vbCr)
                 Application.DoEvents()
                 Sleep(100)
                 ' The site number is padded to two digits, so site 3 sends "fvp 03 off".
-                SerialPort1.Write("fvp " & Format(s, "00") & " off" & Chr(13))
+                SerialPort1.Write("fvp " & Format(s, "00") & " off" & vbCr)
             Case False
                 Debug.Print("force vote off, turning on " & s)
-                SerialPort1.Write("lcm on" & Chr(13))
+                SerialPort1.Write("lcm on" & vbCr)
                 Application.DoEvents()
                 Sleep(100)
-                SerialPort1.Write("fvp " & Format(s, "00") & " on" & Chr(13))
+                SerialPort1.Write("fvp " & Format(s, "00") & " on" & vbCr)
         End Select
         Exit Sub
 
@@ -140,15 +140,15 @@ err1:
         On Error GoTo err1
         Select Case sd(s)
             Case True
-                SerialPort1.Write("lcm on" & Chr(13))
+                SerialPort1.Write("lcm on" & vbCr)
                 Application.DoEvents()
                 Sleep(100)
-                SerialPort1.Write("vdp " & Format(s, "00") & " off" & Chr(13))
+                SerialPort1.Write("vdp " & Format(s, "00") & " off" & vbCr)
             Case False
-                SerialPort1.Write("lcm on" & Chr(13))
+                SerialPort1.Write("lcm on" & vbCr)
                 Application.DoEvents()
                 Sleep(100)
-                SerialPort1.Write("vdp " & Format(s, "00") & " on" & Chr(13))
+                SerialPort1.Write("vdp " & Format(s, "00") & " on" & vbCr)
         End Select
         Exit Sub
 
@@ -197,7 +197,7 @@ err1:
         ' Up to nine passes, each about 100 ms apart, pulling whatever the unit has sent and
         ' appending it to the output box.
         For i = 1 To 9
-            SerialPort1.Write(Chr(13) & Chr(10))
+            SerialPort1.Write(vbCrLf)
             Application.DoEvents()
             Sleep(50)
             rxdata = SerialPort1.ReadExisting()
@@ -206,17 +206,17 @@ err1:
             TxtVoterOutput.Select(TxtVoterOutput.Text.Length, 0)
             If InStr(result, "]-O") Then
                 shpConnected.FillColor = Color.Yellow
-                SerialPort1.Write("PCTL -ECHO OFF" & Chr(13) & Chr(10))
+                SerialPort1.Write("PCTL -ECHO OFF" & vbCrLf)
                 Application.DoEvents()
                 Sleep(50)
-                SerialPort1.Write("dols" & Chr(13) & Chr(10))
+                SerialPort1.Write("dols" & vbCrLf)
                 Application.DoEvents()
                 Sleep(50)
             End If
             ' An "RSS:" reply gets an exit sent back, and the next pass keeps listening.
             If InStr(rxdata, "RSS:") <> 0 Then
                 shpConnected.FillColor = Color.Yellow
-                SerialPort1.Write("exit" & Chr(13) & Chr(10))
+                SerialPort1.Write("exit" & vbCrLf)
                 Application.DoEvents()
                 Sleep(50)
             End If
@@ -252,7 +252,7 @@ err1:
     Private Sub BtnDisconnect_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BtnDisconnect.Click
         On Error GoTo err1
         shpConnected.FillColor = Color.Yellow
-        SerialPort1.Write("exit" & Chr(13) & Chr(10))
+        SerialPort1.Write("exit" & vbCrLf)
         Application.DoEvents()
         Sleep(100)
         TxtVoterOutput.Select(TxtVoterOutput.Text.Length, 0)

@@ -115,10 +115,10 @@ ErrorHandler:
             c = Mid(rxdata, i, 1)
             ' CR and LF never reach the buffer, so CRLF and LFCR both end a line at the CR; a lone
             ' LF never ends one.
-            If c <> Chr(13) And c <> Chr(10) Then
+            If c <> vbCr And c <> vbLf Then
                 buffer &= c
             End If
-            If c = Chr(13) Then
+            If c = vbCr Then
                 result = buffer
                 Debug.Print("Voter1 DataReceived result=" & result)
                 buffer = ""

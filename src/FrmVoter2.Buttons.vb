@@ -44,7 +44,7 @@ ErrorHandler:
 			Case "on"
 				Select Case PTTtype
 					Case 0
-						shpPtt.FillColor = ColorTranslator.FromOle(&H8000000F)
+						shpPtt.FillColor = SystemColors.Control
 						SerialPort2.DtrEnable = False
 						SerialPort2.RtsEnable = False
 					Case 1
@@ -61,19 +61,19 @@ ErrorHandler:
 			Case "off"
 				Select Case PTTtype
 					Case 0
-						shpPtt.FillColor = ColorTranslator.FromOle(&H8000000F)
+						shpPtt.FillColor = SystemColors.Control
 						SerialPort2.DtrEnable = False
 						SerialPort2.RtsEnable = False
 					Case 1
-						shpPtt.FillColor = ColorTranslator.FromOle(&H8000000F)
+						shpPtt.FillColor = SystemColors.Control
 						SerialPort2.DtrEnable = False
 						SerialPort2.RtsEnable = False
 					Case 2
-						shpPtt.FillColor = ColorTranslator.FromOle(&H8000000F)
+						shpPtt.FillColor = SystemColors.Control
 						SerialPort2.DtrEnable = False
 						SerialPort2.RtsEnable = False
 					Case 3
-						shpPtt.FillColor = ColorTranslator.FromOle(&H8000000F)
+						shpPtt.FillColor = SystemColors.Control
 						SerialPort2.DtrEnable = False
 						SerialPort2.RtsEnable = False
 				End Select
@@ -121,7 +121,7 @@ ErrorHandler:
 	Private Sub ClosePorts()
 		On Error GoTo ErrorHandler
 		If SerialPort1.IsOpen Then
-			shpConnected.FillColor = ColorTranslator.FromOle(&H8000000F)
+			shpConnected.FillColor = SystemColors.Control
 			' Sends "exit" to the voter before the port closes.
 			SerialPort1.Write("exit" & vbCrLf)
 			SerialPort1.Close()
